@@ -175,7 +175,7 @@ Module Ruleta
     ' rejects a size of 0.
     fuenteTexto = New Font("Ravie", nTamañoTexto, FontStyle.Bold, GraphicsUnit.Pixel)  ' Tipo de letra que utilizaremos.
     drawFormat = New StringFormat           ' Declaramos el formato con el que dibujaremos
-    frmPrincipal.nUltimoGiro = nGirar       ' Guardamos el valor del giro antes de actualizarlo
+    nUltimoGiro = nGirar       ' Guardamos el valor del giro antes de actualizarlo
     grafGrafico = pPicTureBox.CreateGraphics
     ' This is the angle between circles, not a count: 12 circles give 360 / 12 = 30 degrees.
     nCirculos = 360 / nGradosEntreCirculos  ' Calculamos el número de circulos a rellenar

@@ -31,8 +31,20 @@ Partial Public Class frmPrincipal
     Public Shared bSonido As Boolean
     Public Shared bPanelResuelto As Boolean
 
+    Private nRonda As Int32
+    Private nTurnoRonda As Int32
+    Private nTurnoJugadorPanel As Int32
+    Private nPuntosJugador As Int32
+    Private nTiempo As Int32
+    Private nNumFic As Int32
+    Private bLicencia As Boolean
+    Private cFrasePanel As String
+    Private cNombreComienzaPartida As String
+
     Private cSonidoAcierto As String
     Private cSonidoError As String
+    Private cSonidoSorteo As String
+    Private cSonidoPanelResuelto As String
 
     Public Shared cJugador1 As String
     Public Shared cJugador2 As String
