@@ -11,7 +11,7 @@ Public Class frmAcercaDe
     End Sub
 
     Private Sub frmAcercaDe_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        lblVersion.Text = "Versión " & My.Application.Info.Version.ToString
+        lblVersion.Text = "Versión " & Reflection.Assembly.GetExecutingAssembly().GetName().Version.ToString
         If cContraseña.ComprobarLicenciaCorrectaFichero Then
             lblRegistro.Text = "Copia registrada."
         Else

@@ -227,6 +227,7 @@ Partial Class frmPrincipal
         'tBarra
         '
         Me.tBarra.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tNuevaPartida, Me.ToolStripSeparator1, Me.btnResolver, Me.tsFinalizarPanel, Me.tsOpciones, Me.tsInsertarPanel, Me.tsReglas, Me.ToolStripSeparator2, Me.tsAyuda, Me.tsAcercaDe, Me.ToolStripSeparator3, Me.btnRegistrar, Me.lblRegistro, Me.lblTiempoRegistro})
+        Me.tBarra.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.tBarra.Location = New System.Drawing.Point(0, 0)
         Me.tBarra.Name = "tBarra"
         Me.tBarra.Size = New System.Drawing.Size(960, 25)
@@ -301,7 +302,7 @@ Partial Class frmPrincipal
         'lblRegistro
         '
         Me.lblRegistro.Name = "lblRegistro"
-        Me.lblRegistro.Text = "Versión no registrada. Tiempo restante:"
+        Me.lblRegistro.Text = "Versión no registrada:"
         '
         'lblTiempoRegistro
         '
@@ -1950,7 +1951,7 @@ Partial Class frmPrincipal
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.BackColor = System.Drawing.Color.White
+        Me.BackColor = System.Drawing.Color.LightSteelBlue
         Me.ClientSize = New System.Drawing.Size(960, 560)
         Me.Controls.Add(Me.tBarra)
         Me.Controls.Add(Me.pPic1)
