@@ -100,21 +100,22 @@ Public Class frmMensaje
 	
 	''' <summary>
 	''' Returns the name of the one player whose score beats all three others, or an empty string
-	''' when no one does, which the caller shows as a tie.
+	''' when no one does, which the caller shows as a tie. Scores compare as numbers, an empty seat
+	''' counting as 0.
 	''' </summary>
 	Private Function GanadorPartida() As String
 		GanadorPartida = ""
-		If CStr(fFormulario.lblPuntos1.Text) > CStr(fFormulario.lblPuntos2.Text) And CStr(fFormulario.lblPuntos1.Text) > CStr(fFormulario.lblPuntos3.Text) And CStr(fFormulario.lblPuntos1.Text) > CStr(fFormulario.lblPuntos4.Text) Then
+		If Val(fFormulario.lblPuntos1.Text) > Val(fFormulario.lblPuntos2.Text) And Val(fFormulario.lblPuntos1.Text) > Val(fFormulario.lblPuntos3.Text) And Val(fFormulario.lblPuntos1.Text) > Val(fFormulario.lblPuntos4.Text) Then
 			GanadorPartida = CStr(fFormulario.lblJugador1.Text)
 			
 		Else
-			If CStr(fFormulario.lblPuntos2.Text) > CStr(fFormulario.lblPuntos1.Text) And CStr(fFormulario.lblPuntos2.Text) > CStr(fFormulario.lblPuntos3.Text) And CStr(fFormulario.lblPuntos2.Text) > CStr(fFormulario.lblPuntos4.Text) Then
+			If Val(fFormulario.lblPuntos2.Text) > Val(fFormulario.lblPuntos1.Text) And Val(fFormulario.lblPuntos2.Text) > Val(fFormulario.lblPuntos3.Text) And Val(fFormulario.lblPuntos2.Text) > Val(fFormulario.lblPuntos4.Text) Then
 				GanadorPartida = CStr(fFormulario.lblJugador2.Text)
 			Else
-				If CStr(fFormulario.lblPuntos3.Text) > CStr(fFormulario.lblPuntos1.Text) And CStr(fFormulario.lblPuntos3.Text) > CStr(fFormulario.lblPuntos2.Text) And CStr(fFormulario.lblPuntos3.Text) > CStr(fFormulario.lblPuntos4.Text) Then
+				If Val(fFormulario.lblPuntos3.Text) > Val(fFormulario.lblPuntos1.Text) And Val(fFormulario.lblPuntos3.Text) > Val(fFormulario.lblPuntos2.Text) And Val(fFormulario.lblPuntos3.Text) > Val(fFormulario.lblPuntos4.Text) Then
 					GanadorPartida = CStr(fFormulario.lblJugador3.Text)
 				Else
-					If CStr(fFormulario.lblPuntos4.Text) > CStr(fFormulario.lblPuntos1.Text) And CStr(fFormulario.lblPuntos4.Text) > CStr(fFormulario.lblPuntos2.Text) And CStr(fFormulario.lblPuntos4.Text) > CStr(fFormulario.lblPuntos3.Text) Then
+					If Val(fFormulario.lblPuntos4.Text) > Val(fFormulario.lblPuntos1.Text) And Val(fFormulario.lblPuntos4.Text) > Val(fFormulario.lblPuntos2.Text) And Val(fFormulario.lblPuntos4.Text) > Val(fFormulario.lblPuntos3.Text) Then
 						GanadorPartida = CStr(fFormulario.lblJugador4.Text)
 					Else
 						GanadorPartida = ""

@@ -89,7 +89,7 @@ Partial Public Class frmPrincipal
                 nTurnoJugadorPanel = 4
             End If
 
-            Dim fMensaje As New frmMensaje(True, False, False, 1, TurnoJugador(), 0, My.Application.OpenForms.Item("frmprincipal"))
+            Dim fMensaje As New frmMensaje(True, False, False, 1, TurnoJugador(), 0, My.Application.OpenForms.Item("frmPrincipal"))
             fMensaje.ShowDialog()
 
             lblTurnoExtra.Visible = False
@@ -310,10 +310,9 @@ Partial Public Class frmPrincipal
 
             If cFrase.Chars(I) <> " " Then
                 ' Letters are uppercased, spaces are kept, and digits and punctuation are dropped.
-                ' For example, "¡Hola, mundo!" becomes "HOLA MUNDO".
-                If Char.IsLetter(cFrase(I)) Then
-                    cFraseFormateada += Char.ToUpper(cFrase(I))
-                ElseIf cFrase(I).ToString = "á" Or cFrase(I).ToString = "Á" Then
+                ' For example, "¡Hola, mundo!" becomes "HOLA MUNDO". Accented vowels are tested
+                ' first, since they are letters too, and become plain ones.
+                If cFrase(I).ToString = "á" Or cFrase(I).ToString = "Á" Then
                     cFraseFormateada += "A"
                 ElseIf cFrase(I).ToString = "é" Or cFrase(I).ToString = "É" Then
                     cFraseFormateada += "E"
@@ -323,6 +322,8 @@ Partial Public Class frmPrincipal
                     cFraseFormateada += "O"
                 ElseIf cFrase(I).ToString = "ú" Or cFrase(I).ToString = "Ú" Then
                     cFraseFormateada += "U"
+                ElseIf Char.IsLetter(cFrase(I)) Then
+                    cFraseFormateada += Char.ToUpper(cFrase(I))
                 End If
             Else
                 cFraseFormateada += " "

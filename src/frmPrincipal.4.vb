@@ -554,14 +554,14 @@ Partial Public Class frmPrincipal
             '-------------------- Resolver Panel
             If bFinAutomaticamente Then
                 'Mensaje (ResolverPanel)
-                Dim o As New frmMensaje(False, False, False, nTurnoRonda, TurnoJugador(), 0, My.Application.OpenForms("frmprincipal"))
+                Dim o As New frmMensaje(False, False, False, nTurnoRonda, TurnoJugador(), 0, My.Application.OpenForms("frmPrincipal"))
                 o.ShowDialog()
 
             Else
 
                 ' Only a panel solved by the player shows nPuntosResoverPanel and adds points. A
                 ' panel finished by the timer shows 0 and adds nothing.
-                Dim o As New frmMensaje(False, False, False, nTurnoRonda, TurnoJugador(), nPuntosResoverPanel, My.Application.OpenForms("frmprincipal"))
+                Dim o As New frmMensaje(False, False, False, nTurnoRonda, TurnoJugador(), nPuntosResoverPanel, My.Application.OpenForms("frmPrincipal"))
                 o.ShowDialog()
                 Sumarpuntos(0, True)
             End If
@@ -574,14 +574,14 @@ Partial Public Class frmPrincipal
             ' CambiarRonda must run before this test because it is what advances nRonda.
             If ComprobarFinpartida() Then
                 'Mensaje
-                Dim o As New frmMensaje(False, True, False, 0, TurnoJugador(), nPuntosJugador, My.Application.OpenForms("frmprincipal"))
+                Dim o As New frmMensaje(False, True, False, 0, TurnoJugador(), nPuntosJugador, My.Application.OpenForms("frmPrincipal"))
                 o.ShowDialog()
                 PanelFinalizado()
                 FinalizarPartida()
             Else
                 'Panel siguiente
                 'Mensaje
-                Dim o As New frmMensaje(False, False, True, nRonda, TurnoJugador(), 0, My.Application.OpenForms("frmprincipal"))
+                Dim o As New frmMensaje(False, False, True, nRonda, TurnoJugador(), 0, My.Application.OpenForms("frmPrincipal"))
                 o.ShowDialog()
                 ' The messages above must come before this. PanelFinalizado zeroes the panel pots
                 ' that TurnoJugador reads.
@@ -821,7 +821,7 @@ Partial Public Class frmPrincipal
 
     End Sub
 
-    Private Sub btnA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnA.Click
 
         If bBotonesLetrasBloqueados Then Exit Sub
         ' Vowels are bought first. If ComprarVocal refuses, the letter is not processed and the
@@ -832,21 +832,21 @@ Partial Public Class frmPrincipal
         btnA.Enabled = False
 
     End Sub
-    Private Sub btnB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnB.Click
 
         If bBotonesLetrasBloqueados Then Exit Sub
         ProcesarLetra("B"c)
         btnB.Enabled = False
 
     End Sub
-    Private Sub btnC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnC.Click
 
         If bBotonesLetrasBloqueados Then Exit Sub
         ProcesarLetra("C"c)
         btnC.Enabled = False
 
     End Sub
-    Private Sub btnD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD.Click
 
         If bBotonesLetrasBloqueados Then Exit Sub
         ProcesarLetra("D"c)
@@ -854,7 +854,7 @@ Partial Public Class frmPrincipal
 
     End Sub
 
-    Private Sub btnE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnE.Click
 
         If bBotonesLetrasBloqueados Then Exit Sub
         If Not ComprarVocal() Then Exit Sub
@@ -863,11 +863,182 @@ Partial Public Class frmPrincipal
 
     End Sub
 
-    Private Sub btnF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnF.Click
 
         If bBotonesLetrasBloqueados Then Exit Sub
         ProcesarLetra("F"c)
         btnF.Enabled = False
+
+    End Sub
+
+    Private Sub btnG_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnG.Click
+
+        If bBotonesLetrasBloqueados Then Exit Sub
+        ProcesarLetra("G"c)
+        btnG.Enabled = False
+
+    End Sub
+
+    Private Sub btnH_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnH.Click
+
+        If bBotonesLetrasBloqueados Then Exit Sub
+        ProcesarLetra("H"c)
+        btnH.Enabled = False
+
+    End Sub
+
+    Private Sub btnI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnI.Click
+
+        If bBotonesLetrasBloqueados Then Exit Sub
+        If Not ComprarVocal() Then Exit Sub
+        ProcesarLetra("I"c)
+        btnI.Enabled = False
+
+    End Sub
+
+    Private Sub btnJ_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnJ.Click
+
+        If bBotonesLetrasBloqueados Then Exit Sub
+        ProcesarLetra("J"c)
+        btnJ.Enabled = False
+
+    End Sub
+
+    Private Sub btnK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnK.Click
+
+        If bBotonesLetrasBloqueados Then Exit Sub
+        ProcesarLetra("K"c)
+        btnK.Enabled = False
+
+    End Sub
+
+    Private Sub btnL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnL.Click
+
+        If bBotonesLetrasBloqueados Then Exit Sub
+        ProcesarLetra("L"c)
+        btnL.Enabled = False
+
+    End Sub
+
+    Private Sub btnM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnM.Click
+
+        If bBotonesLetrasBloqueados Then Exit Sub
+        ProcesarLetra("M"c)
+        btnM.Enabled = False
+
+    End Sub
+
+    Private Sub btnN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnN.Click
+
+        If bBotonesLetrasBloqueados Then Exit Sub
+        ProcesarLetra("N"c)
+        btnN.Enabled = False
+
+    End Sub
+
+    Private Sub btnÑ_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnÑ.Click
+
+        If bBotonesLetrasBloqueados Then Exit Sub
+        ProcesarLetra("Ñ"c)
+        btnÑ.Enabled = False
+
+    End Sub
+
+    Private Sub btnO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnO.Click
+
+        If bBotonesLetrasBloqueados Then Exit Sub
+        If Not ComprarVocal() Then Exit Sub
+        ProcesarLetra("O"c)
+        btnO.Enabled = False
+
+    End Sub
+
+    Private Sub btnP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnP.Click
+
+        If bBotonesLetrasBloqueados Then Exit Sub
+        ProcesarLetra("P"c)
+        btnP.Enabled = False
+
+    End Sub
+
+    Private Sub btnQ_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnQ.Click
+
+        If bBotonesLetrasBloqueados Then Exit Sub
+        ProcesarLetra("Q"c)
+        btnQ.Enabled = False
+
+    End Sub
+
+    Private Sub btnR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnR.Click
+
+        If bBotonesLetrasBloqueados Then Exit Sub
+        ProcesarLetra("R"c)
+        btnR.Enabled = False
+
+    End Sub
+
+    Private Sub btnS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnS.Click
+
+        If bBotonesLetrasBloqueados Then Exit Sub
+        ProcesarLetra("S"c)
+        btnS.Enabled = False
+
+    End Sub
+
+    Private Sub btnT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnT.Click
+
+        If bBotonesLetrasBloqueados Then Exit Sub
+        ProcesarLetra("T"c)
+        btnT.Enabled = False
+
+    End Sub
+
+    Private Sub btnU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnU.Click
+
+        If bBotonesLetrasBloqueados Then Exit Sub
+        If Not ComprarVocal() Then Exit Sub
+        ProcesarLetra("U"c)
+        btnU.Enabled = False
+
+    End Sub
+
+    Private Sub btnV_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnV.Click
+
+        If bBotonesLetrasBloqueados Then Exit Sub
+        ProcesarLetra("V"c)
+        btnV.Enabled = False
+
+    End Sub
+
+    Private Sub btnW_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnW.Click
+
+        If bBotonesLetrasBloqueados Then Exit Sub
+        ProcesarLetra("W"c)
+        btnW.Enabled = False
+
+    End Sub
+
+    Private Sub btnX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnX.Click
+
+        If bBotonesLetrasBloqueados Then Exit Sub
+        ProcesarLetra("X"c)
+        btnX.Enabled = False
+
+    End Sub
+
+    Private Sub btnY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnY.Click
+
+        If bBotonesLetrasBloqueados Then Exit Sub
+        ProcesarLetra("Y"c)
+        btnY.Enabled = False
+
+    End Sub
+
+    Private Sub btnZ_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnZ.Click
+
+        If bBotonesLetrasBloqueados Then Exit Sub
+        ProcesarLetra("Z"c)
+        btnZ.Enabled = False
 
     End Sub
 

@@ -623,9 +623,9 @@ Partial Public Class frmPrincipal
 
             tInformacion2.Enabled = True
 
-            ' Only the five uppercase unaccented vowels are excluded here. Any other character
-            ' that matched, including an accented vowel, is scored. A vowel still reveals its
-            ' tiles and keeps the turn, but earns nothing.
+            ' The five vowels are excluded here; DarFormatoFrase has already made accented vowels
+            ' plain, so every other letter that matched is a consonant and is scored. A vowel still
+            ' reveals its tiles and keeps the turn, but earns nothing.
             If cLetra <> "A" And cLetra <> "E" And cLetra <> "I" And cLetra <> "O" And cLetra <> "U" Then
 
                 ' Points are added before the message is built. The message works out its own

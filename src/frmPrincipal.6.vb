@@ -263,11 +263,11 @@ Partial Public Class frmPrincipal
         Else
             bSonido = False
         End If
-        ' tiempoJugador is in milliseconds. For example, 30000 gives 30 seconds and a 3000 ms
-        ' tick. CInt rounds halves to even, so 2500 gives 2.
+        ' tiempoJugador is in milliseconds. For example, 30000 gives 30 seconds. CInt rounds
+        ' halves to even, so 2500 gives 2.
         nTiempoJugador = CInt(dr("tiempoJugador") / 1000) 'tiempo en segundos que se muestra el contador para resolver panel
-        ' Values under 6 round this interval to 0, and a Timer rejects any interval below 1.
-        tJugador.Interval = CInt(dr("tiempoJugador") / 10)
+        ' Each tick of the turn clock is one of those seconds.
+        tJugador.Interval = 1000
 
         'almacena el máximo de rondas del juego
         nMaximoRondas = CInt(dr("rondas"))

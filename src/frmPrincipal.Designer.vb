@@ -320,9 +320,10 @@ Partial Class frmPrincipal
         '
         'lbl1
         '
-        Me.lbl1.BackColor = System.Drawing.Color.White
+        Me.lbl1.BackColor = System.Drawing.Color.Transparent
         Me.lbl1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl1.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl1.ForeColor = System.Drawing.Color.White
         Me.lbl1.Name = "lbl1"
         Me.lbl1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl1.Visible = False
@@ -338,9 +339,10 @@ Partial Class frmPrincipal
         '
         'lbl2
         '
-        Me.lbl2.BackColor = System.Drawing.Color.White
+        Me.lbl2.BackColor = System.Drawing.Color.Transparent
         Me.lbl2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl2.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl2.ForeColor = System.Drawing.Color.White
         Me.lbl2.Name = "lbl2"
         Me.lbl2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl2.Visible = False
@@ -356,9 +358,10 @@ Partial Class frmPrincipal
         '
         'lbl3
         '
-        Me.lbl3.BackColor = System.Drawing.Color.White
+        Me.lbl3.BackColor = System.Drawing.Color.Transparent
         Me.lbl3.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl3.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl3.ForeColor = System.Drawing.Color.White
         Me.lbl3.Name = "lbl3"
         Me.lbl3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl3.Visible = False
@@ -374,9 +377,10 @@ Partial Class frmPrincipal
         '
         'lbl4
         '
-        Me.lbl4.BackColor = System.Drawing.Color.White
+        Me.lbl4.BackColor = System.Drawing.Color.Transparent
         Me.lbl4.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl4.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl4.ForeColor = System.Drawing.Color.White
         Me.lbl4.Name = "lbl4"
         Me.lbl4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl4.Visible = False
@@ -392,9 +396,10 @@ Partial Class frmPrincipal
         '
         'lbl5
         '
-        Me.lbl5.BackColor = System.Drawing.Color.White
+        Me.lbl5.BackColor = System.Drawing.Color.Transparent
         Me.lbl5.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl5.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl5.ForeColor = System.Drawing.Color.White
         Me.lbl5.Name = "lbl5"
         Me.lbl5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl5.Visible = False
@@ -410,9 +415,10 @@ Partial Class frmPrincipal
         '
         'lbl6
         '
-        Me.lbl6.BackColor = System.Drawing.Color.White
+        Me.lbl6.BackColor = System.Drawing.Color.Transparent
         Me.lbl6.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl6.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl6.ForeColor = System.Drawing.Color.White
         Me.lbl6.Name = "lbl6"
         Me.lbl6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl6.Visible = False
@@ -428,9 +434,10 @@ Partial Class frmPrincipal
         '
         'lbl7
         '
-        Me.lbl7.BackColor = System.Drawing.Color.White
+        Me.lbl7.BackColor = System.Drawing.Color.Transparent
         Me.lbl7.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl7.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl7.ForeColor = System.Drawing.Color.White
         Me.lbl7.Name = "lbl7"
         Me.lbl7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl7.Visible = False
@@ -446,9 +453,10 @@ Partial Class frmPrincipal
         '
         'lbl8
         '
-        Me.lbl8.BackColor = System.Drawing.Color.White
+        Me.lbl8.BackColor = System.Drawing.Color.Transparent
         Me.lbl8.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl8.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl8.ForeColor = System.Drawing.Color.White
         Me.lbl8.Name = "lbl8"
         Me.lbl8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl8.Visible = False
@@ -464,9 +472,10 @@ Partial Class frmPrincipal
         '
         'lbl9
         '
-        Me.lbl9.BackColor = System.Drawing.Color.White
+        Me.lbl9.BackColor = System.Drawing.Color.Transparent
         Me.lbl9.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl9.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl9.ForeColor = System.Drawing.Color.White
         Me.lbl9.Name = "lbl9"
         Me.lbl9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl9.Visible = False
@@ -482,9 +491,10 @@ Partial Class frmPrincipal
         '
         'lbl10
         '
-        Me.lbl10.BackColor = System.Drawing.Color.White
+        Me.lbl10.BackColor = System.Drawing.Color.Transparent
         Me.lbl10.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl10.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl10.ForeColor = System.Drawing.Color.White
         Me.lbl10.Name = "lbl10"
         Me.lbl10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl10.Visible = False
@@ -500,9 +510,10 @@ Partial Class frmPrincipal
         '
         'lbl11
         '
-        Me.lbl11.BackColor = System.Drawing.Color.White
+        Me.lbl11.BackColor = System.Drawing.Color.Transparent
         Me.lbl11.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl11.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl11.ForeColor = System.Drawing.Color.White
         Me.lbl11.Name = "lbl11"
         Me.lbl11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl11.Visible = False
@@ -518,9 +529,10 @@ Partial Class frmPrincipal
         '
         'lbl12
         '
-        Me.lbl12.BackColor = System.Drawing.Color.White
+        Me.lbl12.BackColor = System.Drawing.Color.Transparent
         Me.lbl12.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl12.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl12.ForeColor = System.Drawing.Color.White
         Me.lbl12.Name = "lbl12"
         Me.lbl12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl12.Visible = False
@@ -536,9 +548,10 @@ Partial Class frmPrincipal
         '
         'lbl13
         '
-        Me.lbl13.BackColor = System.Drawing.Color.White
+        Me.lbl13.BackColor = System.Drawing.Color.Transparent
         Me.lbl13.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl13.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl13.ForeColor = System.Drawing.Color.White
         Me.lbl13.Name = "lbl13"
         Me.lbl13.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl13.Visible = False
@@ -554,9 +567,10 @@ Partial Class frmPrincipal
         '
         'lbl14
         '
-        Me.lbl14.BackColor = System.Drawing.Color.White
+        Me.lbl14.BackColor = System.Drawing.Color.Transparent
         Me.lbl14.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl14.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl14.ForeColor = System.Drawing.Color.White
         Me.lbl14.Name = "lbl14"
         Me.lbl14.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl14.Visible = False
@@ -572,9 +586,10 @@ Partial Class frmPrincipal
         '
         'lbl15
         '
-        Me.lbl15.BackColor = System.Drawing.Color.White
+        Me.lbl15.BackColor = System.Drawing.Color.Transparent
         Me.lbl15.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl15.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl15.ForeColor = System.Drawing.Color.White
         Me.lbl15.Name = "lbl15"
         Me.lbl15.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl15.Visible = False
@@ -590,9 +605,10 @@ Partial Class frmPrincipal
         '
         'lbl16
         '
-        Me.lbl16.BackColor = System.Drawing.Color.White
+        Me.lbl16.BackColor = System.Drawing.Color.Transparent
         Me.lbl16.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl16.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl16.ForeColor = System.Drawing.Color.White
         Me.lbl16.Name = "lbl16"
         Me.lbl16.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl16.Visible = False
@@ -608,9 +624,10 @@ Partial Class frmPrincipal
         '
         'lbl17
         '
-        Me.lbl17.BackColor = System.Drawing.Color.White
+        Me.lbl17.BackColor = System.Drawing.Color.Transparent
         Me.lbl17.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl17.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl17.ForeColor = System.Drawing.Color.White
         Me.lbl17.Name = "lbl17"
         Me.lbl17.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl17.Visible = False
@@ -626,9 +643,10 @@ Partial Class frmPrincipal
         '
         'lbl18
         '
-        Me.lbl18.BackColor = System.Drawing.Color.White
+        Me.lbl18.BackColor = System.Drawing.Color.Transparent
         Me.lbl18.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl18.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl18.ForeColor = System.Drawing.Color.White
         Me.lbl18.Name = "lbl18"
         Me.lbl18.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl18.Visible = False
@@ -644,9 +662,10 @@ Partial Class frmPrincipal
         '
         'lbl19
         '
-        Me.lbl19.BackColor = System.Drawing.Color.White
+        Me.lbl19.BackColor = System.Drawing.Color.Transparent
         Me.lbl19.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl19.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl19.ForeColor = System.Drawing.Color.White
         Me.lbl19.Name = "lbl19"
         Me.lbl19.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl19.Visible = False
@@ -662,9 +681,10 @@ Partial Class frmPrincipal
         '
         'lbl20
         '
-        Me.lbl20.BackColor = System.Drawing.Color.White
+        Me.lbl20.BackColor = System.Drawing.Color.Transparent
         Me.lbl20.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl20.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl20.ForeColor = System.Drawing.Color.White
         Me.lbl20.Name = "lbl20"
         Me.lbl20.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl20.Visible = False
@@ -680,9 +700,10 @@ Partial Class frmPrincipal
         '
         'lbl21
         '
-        Me.lbl21.BackColor = System.Drawing.Color.White
+        Me.lbl21.BackColor = System.Drawing.Color.Transparent
         Me.lbl21.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl21.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl21.ForeColor = System.Drawing.Color.White
         Me.lbl21.Name = "lbl21"
         Me.lbl21.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl21.Visible = False
@@ -698,9 +719,10 @@ Partial Class frmPrincipal
         '
         'lbl22
         '
-        Me.lbl22.BackColor = System.Drawing.Color.White
+        Me.lbl22.BackColor = System.Drawing.Color.Transparent
         Me.lbl22.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl22.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl22.ForeColor = System.Drawing.Color.White
         Me.lbl22.Name = "lbl22"
         Me.lbl22.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl22.Visible = False
@@ -716,9 +738,10 @@ Partial Class frmPrincipal
         '
         'lbl23
         '
-        Me.lbl23.BackColor = System.Drawing.Color.White
+        Me.lbl23.BackColor = System.Drawing.Color.Transparent
         Me.lbl23.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl23.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl23.ForeColor = System.Drawing.Color.White
         Me.lbl23.Name = "lbl23"
         Me.lbl23.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl23.Visible = False
@@ -734,9 +757,10 @@ Partial Class frmPrincipal
         '
         'lbl24
         '
-        Me.lbl24.BackColor = System.Drawing.Color.White
+        Me.lbl24.BackColor = System.Drawing.Color.Transparent
         Me.lbl24.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl24.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl24.ForeColor = System.Drawing.Color.White
         Me.lbl24.Name = "lbl24"
         Me.lbl24.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl24.Visible = False
@@ -752,9 +776,10 @@ Partial Class frmPrincipal
         '
         'lbl25
         '
-        Me.lbl25.BackColor = System.Drawing.Color.White
+        Me.lbl25.BackColor = System.Drawing.Color.Transparent
         Me.lbl25.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl25.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl25.ForeColor = System.Drawing.Color.White
         Me.lbl25.Name = "lbl25"
         Me.lbl25.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl25.Visible = False
@@ -770,9 +795,10 @@ Partial Class frmPrincipal
         '
         'lbl26
         '
-        Me.lbl26.BackColor = System.Drawing.Color.White
+        Me.lbl26.BackColor = System.Drawing.Color.Transparent
         Me.lbl26.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl26.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl26.ForeColor = System.Drawing.Color.White
         Me.lbl26.Name = "lbl26"
         Me.lbl26.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl26.Visible = False
@@ -788,9 +814,10 @@ Partial Class frmPrincipal
         '
         'lbl27
         '
-        Me.lbl27.BackColor = System.Drawing.Color.White
+        Me.lbl27.BackColor = System.Drawing.Color.Transparent
         Me.lbl27.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl27.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl27.ForeColor = System.Drawing.Color.White
         Me.lbl27.Name = "lbl27"
         Me.lbl27.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl27.Visible = False
@@ -806,9 +833,10 @@ Partial Class frmPrincipal
         '
         'lbl28
         '
-        Me.lbl28.BackColor = System.Drawing.Color.White
+        Me.lbl28.BackColor = System.Drawing.Color.Transparent
         Me.lbl28.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl28.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl28.ForeColor = System.Drawing.Color.White
         Me.lbl28.Name = "lbl28"
         Me.lbl28.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl28.Visible = False
@@ -824,9 +852,10 @@ Partial Class frmPrincipal
         '
         'lbl29
         '
-        Me.lbl29.BackColor = System.Drawing.Color.White
+        Me.lbl29.BackColor = System.Drawing.Color.Transparent
         Me.lbl29.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl29.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl29.ForeColor = System.Drawing.Color.White
         Me.lbl29.Name = "lbl29"
         Me.lbl29.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl29.Visible = False
@@ -842,9 +871,10 @@ Partial Class frmPrincipal
         '
         'lbl30
         '
-        Me.lbl30.BackColor = System.Drawing.Color.White
+        Me.lbl30.BackColor = System.Drawing.Color.Transparent
         Me.lbl30.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl30.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl30.ForeColor = System.Drawing.Color.White
         Me.lbl30.Name = "lbl30"
         Me.lbl30.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl30.Visible = False
@@ -860,9 +890,10 @@ Partial Class frmPrincipal
         '
         'lbl31
         '
-        Me.lbl31.BackColor = System.Drawing.Color.White
+        Me.lbl31.BackColor = System.Drawing.Color.Transparent
         Me.lbl31.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl31.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl31.ForeColor = System.Drawing.Color.White
         Me.lbl31.Name = "lbl31"
         Me.lbl31.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl31.Visible = False
@@ -878,9 +909,10 @@ Partial Class frmPrincipal
         '
         'lbl32
         '
-        Me.lbl32.BackColor = System.Drawing.Color.White
+        Me.lbl32.BackColor = System.Drawing.Color.Transparent
         Me.lbl32.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl32.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl32.ForeColor = System.Drawing.Color.White
         Me.lbl32.Name = "lbl32"
         Me.lbl32.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl32.Visible = False
@@ -896,9 +928,10 @@ Partial Class frmPrincipal
         '
         'lbl33
         '
-        Me.lbl33.BackColor = System.Drawing.Color.White
+        Me.lbl33.BackColor = System.Drawing.Color.Transparent
         Me.lbl33.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl33.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl33.ForeColor = System.Drawing.Color.White
         Me.lbl33.Name = "lbl33"
         Me.lbl33.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl33.Visible = False
@@ -914,9 +947,10 @@ Partial Class frmPrincipal
         '
         'lbl34
         '
-        Me.lbl34.BackColor = System.Drawing.Color.White
+        Me.lbl34.BackColor = System.Drawing.Color.Transparent
         Me.lbl34.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl34.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl34.ForeColor = System.Drawing.Color.White
         Me.lbl34.Name = "lbl34"
         Me.lbl34.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl34.Visible = False
@@ -932,9 +966,10 @@ Partial Class frmPrincipal
         '
         'lbl35
         '
-        Me.lbl35.BackColor = System.Drawing.Color.White
+        Me.lbl35.BackColor = System.Drawing.Color.Transparent
         Me.lbl35.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl35.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl35.ForeColor = System.Drawing.Color.White
         Me.lbl35.Name = "lbl35"
         Me.lbl35.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl35.Visible = False
@@ -950,9 +985,10 @@ Partial Class frmPrincipal
         '
         'lbl36
         '
-        Me.lbl36.BackColor = System.Drawing.Color.White
+        Me.lbl36.BackColor = System.Drawing.Color.Transparent
         Me.lbl36.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl36.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl36.ForeColor = System.Drawing.Color.White
         Me.lbl36.Name = "lbl36"
         Me.lbl36.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl36.Visible = False
@@ -968,9 +1004,10 @@ Partial Class frmPrincipal
         '
         'lbl37
         '
-        Me.lbl37.BackColor = System.Drawing.Color.White
+        Me.lbl37.BackColor = System.Drawing.Color.Transparent
         Me.lbl37.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl37.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl37.ForeColor = System.Drawing.Color.White
         Me.lbl37.Name = "lbl37"
         Me.lbl37.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl37.Visible = False
@@ -986,9 +1023,10 @@ Partial Class frmPrincipal
         '
         'lbl38
         '
-        Me.lbl38.BackColor = System.Drawing.Color.White
+        Me.lbl38.BackColor = System.Drawing.Color.Transparent
         Me.lbl38.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl38.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl38.ForeColor = System.Drawing.Color.White
         Me.lbl38.Name = "lbl38"
         Me.lbl38.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl38.Visible = False
@@ -1004,9 +1042,10 @@ Partial Class frmPrincipal
         '
         'lbl39
         '
-        Me.lbl39.BackColor = System.Drawing.Color.White
+        Me.lbl39.BackColor = System.Drawing.Color.Transparent
         Me.lbl39.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl39.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl39.ForeColor = System.Drawing.Color.White
         Me.lbl39.Name = "lbl39"
         Me.lbl39.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl39.Visible = False
@@ -1022,9 +1061,10 @@ Partial Class frmPrincipal
         '
         'lbl40
         '
-        Me.lbl40.BackColor = System.Drawing.Color.White
+        Me.lbl40.BackColor = System.Drawing.Color.Transparent
         Me.lbl40.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl40.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl40.ForeColor = System.Drawing.Color.White
         Me.lbl40.Name = "lbl40"
         Me.lbl40.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl40.Visible = False
@@ -1040,9 +1080,10 @@ Partial Class frmPrincipal
         '
         'lbl41
         '
-        Me.lbl41.BackColor = System.Drawing.Color.White
+        Me.lbl41.BackColor = System.Drawing.Color.Transparent
         Me.lbl41.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl41.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl41.ForeColor = System.Drawing.Color.White
         Me.lbl41.Name = "lbl41"
         Me.lbl41.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl41.Visible = False
@@ -1058,9 +1099,10 @@ Partial Class frmPrincipal
         '
         'lbl42
         '
-        Me.lbl42.BackColor = System.Drawing.Color.White
+        Me.lbl42.BackColor = System.Drawing.Color.Transparent
         Me.lbl42.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl42.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl42.ForeColor = System.Drawing.Color.White
         Me.lbl42.Name = "lbl42"
         Me.lbl42.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl42.Visible = False
@@ -1076,9 +1118,10 @@ Partial Class frmPrincipal
         '
         'lbl43
         '
-        Me.lbl43.BackColor = System.Drawing.Color.White
+        Me.lbl43.BackColor = System.Drawing.Color.Transparent
         Me.lbl43.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl43.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl43.ForeColor = System.Drawing.Color.White
         Me.lbl43.Name = "lbl43"
         Me.lbl43.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl43.Visible = False
@@ -1094,9 +1137,10 @@ Partial Class frmPrincipal
         '
         'lbl44
         '
-        Me.lbl44.BackColor = System.Drawing.Color.White
+        Me.lbl44.BackColor = System.Drawing.Color.Transparent
         Me.lbl44.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl44.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl44.ForeColor = System.Drawing.Color.White
         Me.lbl44.Name = "lbl44"
         Me.lbl44.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl44.Visible = False
@@ -1112,9 +1156,10 @@ Partial Class frmPrincipal
         '
         'lbl45
         '
-        Me.lbl45.BackColor = System.Drawing.Color.White
+        Me.lbl45.BackColor = System.Drawing.Color.Transparent
         Me.lbl45.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl45.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl45.ForeColor = System.Drawing.Color.White
         Me.lbl45.Name = "lbl45"
         Me.lbl45.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl45.Visible = False
@@ -1130,9 +1175,10 @@ Partial Class frmPrincipal
         '
         'lbl46
         '
-        Me.lbl46.BackColor = System.Drawing.Color.White
+        Me.lbl46.BackColor = System.Drawing.Color.Transparent
         Me.lbl46.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl46.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl46.ForeColor = System.Drawing.Color.White
         Me.lbl46.Name = "lbl46"
         Me.lbl46.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl46.Visible = False
@@ -1148,9 +1194,10 @@ Partial Class frmPrincipal
         '
         'lbl47
         '
-        Me.lbl47.BackColor = System.Drawing.Color.White
+        Me.lbl47.BackColor = System.Drawing.Color.Transparent
         Me.lbl47.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl47.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl47.ForeColor = System.Drawing.Color.White
         Me.lbl47.Name = "lbl47"
         Me.lbl47.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl47.Visible = False
@@ -1166,9 +1213,10 @@ Partial Class frmPrincipal
         '
         'lbl48
         '
-        Me.lbl48.BackColor = System.Drawing.Color.White
+        Me.lbl48.BackColor = System.Drawing.Color.Transparent
         Me.lbl48.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl48.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl48.ForeColor = System.Drawing.Color.White
         Me.lbl48.Name = "lbl48"
         Me.lbl48.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl48.Visible = False
@@ -1184,9 +1232,10 @@ Partial Class frmPrincipal
         '
         'lbl49
         '
-        Me.lbl49.BackColor = System.Drawing.Color.White
+        Me.lbl49.BackColor = System.Drawing.Color.Transparent
         Me.lbl49.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl49.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl49.ForeColor = System.Drawing.Color.White
         Me.lbl49.Name = "lbl49"
         Me.lbl49.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl49.Visible = False
@@ -1202,9 +1251,10 @@ Partial Class frmPrincipal
         '
         'lbl50
         '
-        Me.lbl50.BackColor = System.Drawing.Color.White
+        Me.lbl50.BackColor = System.Drawing.Color.Transparent
         Me.lbl50.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl50.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl50.ForeColor = System.Drawing.Color.White
         Me.lbl50.Name = "lbl50"
         Me.lbl50.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl50.Visible = False
@@ -1220,9 +1270,10 @@ Partial Class frmPrincipal
         '
         'lbl51
         '
-        Me.lbl51.BackColor = System.Drawing.Color.White
+        Me.lbl51.BackColor = System.Drawing.Color.Transparent
         Me.lbl51.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl51.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl51.ForeColor = System.Drawing.Color.White
         Me.lbl51.Name = "lbl51"
         Me.lbl51.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl51.Visible = False
@@ -1238,9 +1289,10 @@ Partial Class frmPrincipal
         '
         'lbl52
         '
-        Me.lbl52.BackColor = System.Drawing.Color.White
+        Me.lbl52.BackColor = System.Drawing.Color.Transparent
         Me.lbl52.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl52.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl52.ForeColor = System.Drawing.Color.White
         Me.lbl52.Name = "lbl52"
         Me.lbl52.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl52.Visible = False
@@ -1256,9 +1308,10 @@ Partial Class frmPrincipal
         '
         'lbl53
         '
-        Me.lbl53.BackColor = System.Drawing.Color.White
+        Me.lbl53.BackColor = System.Drawing.Color.Transparent
         Me.lbl53.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl53.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl53.ForeColor = System.Drawing.Color.White
         Me.lbl53.Name = "lbl53"
         Me.lbl53.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl53.Visible = False
@@ -1274,9 +1327,10 @@ Partial Class frmPrincipal
         '
         'lbl54
         '
-        Me.lbl54.BackColor = System.Drawing.Color.White
+        Me.lbl54.BackColor = System.Drawing.Color.Transparent
         Me.lbl54.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl54.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl54.ForeColor = System.Drawing.Color.White
         Me.lbl54.Name = "lbl54"
         Me.lbl54.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl54.Visible = False
@@ -1292,9 +1346,10 @@ Partial Class frmPrincipal
         '
         'lbl55
         '
-        Me.lbl55.BackColor = System.Drawing.Color.White
+        Me.lbl55.BackColor = System.Drawing.Color.Transparent
         Me.lbl55.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl55.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl55.ForeColor = System.Drawing.Color.White
         Me.lbl55.Name = "lbl55"
         Me.lbl55.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl55.Visible = False
@@ -1310,9 +1365,10 @@ Partial Class frmPrincipal
         '
         'lbl56
         '
-        Me.lbl56.BackColor = System.Drawing.Color.White
+        Me.lbl56.BackColor = System.Drawing.Color.Transparent
         Me.lbl56.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbl56.Font = New System.Drawing.Font("Verdana", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl56.ForeColor = System.Drawing.Color.White
         Me.lbl56.Name = "lbl56"
         Me.lbl56.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl56.Visible = False
