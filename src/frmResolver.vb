@@ -921,16 +921,16 @@ Public Class frmResolver
     End Sub
 
     ''' <summary>
-    ''' tReloj starts before the message box. MsgBox runs a modal loop that still dispatches timer
-    ''' messages, so with the designer interval of 20 ms, Tick can run, and close this form, while
-    ''' the box is still open. bPanelResuelto becomes False only after the box is dismissed.
+    ''' tReloj starts once the message box is dismissed. While the box is open this form is
+    ''' disabled, and under Mono a disabled form ignores Close, so a Tick then would leave it open
+    ''' for good. With the designer interval of 20 ms, Tick closes the form just after the box.
     ''' </summary>
     Private Sub PanelNoResuelto()
         'el panel no está resuelto correctamente. Pierde el turno.
-        tReloj.Enabled = True
         MsgBox("El panel no se ha resuelto corréctamente. Perderá su turno.", MsgBoxStyle.Information, "Atención")
         ' False is what tells the main game the turn is lost.
         frmPrincipal.bPanelResuelto = False     'pierde el turno
+        tReloj.Enabled = True
     End Sub
 
     ''' <summary>
