@@ -52,6 +52,7 @@ Partial Public Class frmPrincipal
 
             Dim fCrearJugadores As New frmJugadores()
             fCrearJugadores.ShowDialog()
+            fCrearJugadores.Dispose()
 
             Jugadores()
 
@@ -123,6 +124,7 @@ Partial Public Class frmPrincipal
         tJugador.Enabled = False
         Dim fResolver As New frmResolver(cFrasePanel, My.Application.OpenForms.Item("frmPrincipal"))
         fResolver.ShowDialog()
+        fResolver.Dispose()
         btnResolver.BackColor = Color.Transparent
         btnResolver.Enabled = False
         lblTiempo.Text = nTiempoJugador
@@ -178,6 +180,7 @@ Partial Public Class frmPrincipal
     Private Sub tsOpciones_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsOpciones.Click
         Dim fOpciones As New frmOpciones
         fOpciones.ShowDialog()
+        fOpciones.Dispose()
         ' This runs only after the modal options dialog has closed.
         DatosBBDD()
     End Sub
@@ -185,6 +188,7 @@ Partial Public Class frmPrincipal
     Private Sub tsInsertarPanel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsInsertarPanel.Click
         Dim fInsertarPanel As New frmInsertarPanel
         fInsertarPanel.ShowDialog()
+        fInsertarPanel.Dispose()
     End Sub
 
     Private Sub tsReglas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsReglas.Click
@@ -203,6 +207,7 @@ Partial Public Class frmPrincipal
         If Not cContraseña.ComprobarLicenciaCorrectaFichero Then
             Dim fLicencia As New frmLicencia(cContraseña, True)
             fLicencia.ShowDialog()
+            fLicencia.Dispose()
 
             ' The license file is checked again after the dialog, and the form closes only if it
             ' is now valid.

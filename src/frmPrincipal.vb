@@ -163,9 +163,10 @@ Partial Public Class frmPrincipal
         PonerTapasColor(True)
 
         Pic.Image = iImagenes.Images(3)
-        ' Both timers stop so that no later tick changes the board after the game has ended.
+        ' The timers stop so that no later tick changes the board after the game has ended.
         tReloj.Enabled = False
         tJugador.Enabled = False
+        tRegistro.Enabled = False
 
         ' Shows the full per-player time again rather than whatever was left when the game
         ' stopped.

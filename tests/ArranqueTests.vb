@@ -50,13 +50,27 @@ Public Class ArranqueTests
 
     <Fact>
     Public Sub SinRegistrarLaPartidaTerminaALos90Segundos()
-        Dim dInicio As Date = Date.Now
+        ' A game ended by "Finalizar partida" leaves the counter at 90 and still.
         Dim t As frmPrincipal = Partida("TOMAR EL PELO", "Ana")
         Assert.NotEqual("90", t.lblTiempoRegistro.Text)
-        Respuestas.Caja()
-        Esperar(Function() Respuestas.Cajas.Count = 1, 100)
+        Respuestas.Caja(DialogResult.Yes)
+        t.tNuevaPartida.PerformClick()
+        Dim dQuieto As Date = Date.Now.AddSeconds(2)
+        Esperar(Function() Date.Now > dQuieto)
+        Assert.Equal("90", t.lblTiempoRegistro.Text)
+
+        ' The next game starts from 90 and ends when it runs out.
+        Dim cAlEmpezar As String = ""
+        Respuestas.Cuando("frmJugadores", Sub(f)
+                                              cAlEmpezar = t.lblTiempoRegistro.Text
+                                              Sentar(CType(f, frmJugadores), {"Ana"})
+                                          End Sub).Mensaje().Caja()
+        Dim dInicio As Date = Date.Now
+        t.tNuevaPartida.PerformClick()
+        Assert.Equal("90", cAlEmpezar)
+        Esperar(Function() Respuestas.Cajas.Count = 2, 100)
         Assert.InRange((Date.Now - dInicio).TotalSeconds, 89, 100)
-        Assert.Equal("EL juego no ha sido registrado. Las partidas sólo podrán durar 90 segundos. ¡Regístrelo a través de SMS! Visite: www.juegos-panel.example", Respuestas.Cajas(0))
+        Assert.Equal("EL juego no ha sido registrado. Las partidas sólo podrán durar 90 segundos. ¡Regístrelo a través de SMS! Visite: www.juegos-panel.example", Respuestas.Cajas(1))
         Esperar(Function() t.tNuevaPartida.Text = "Nueva partida")
         Assert.Equal("90", t.lblTiempoRegistro.Text)
     End Sub
