@@ -269,6 +269,9 @@ Module Ruleta
 
     Next
 
+    grafGrafico.Dispose()
+    fuenteTexto.Dispose()
+    drawFormat.Dispose()
   End Sub
 
 #End Region

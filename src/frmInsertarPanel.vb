@@ -58,22 +58,21 @@ Public Class frmInsertarPanel
 
         ' Restricción de letras. Ya que el sistema las acepta, hay que re-asignar el correcto valor a las letras especiales encontradas.
         If e.KeyChar = "Á" Then
-            ' Handled drops the accented key, and the plain vowel is appended to the end of the
-            ' text instead.
+            ' Handled drops the accented key, and the plain vowel takes its place at the caret.
             e.Handled = True
-            txtTexto.Text &= "A"
+            txtTexto.SelectedText = "A"
         ElseIf e.KeyChar = "É" Then
             e.Handled = True
-            txtTexto.Text &= "E"
+            txtTexto.SelectedText = "E"
         ElseIf e.KeyChar = "Í" Then
             e.Handled = True
-            txtTexto.Text &= "I"
+            txtTexto.SelectedText = "I"
         ElseIf e.KeyChar = "Ó" Then
             e.Handled = True
-            txtTexto.Text &= "O"
+            txtTexto.SelectedText = "O"
         ElseIf e.KeyChar = "Ú" Then
             e.Handled = True
-            txtTexto.Text &= "U"
+            txtTexto.SelectedText = "U"
         End If
     End Sub
 

@@ -57,6 +57,7 @@ Public Class frmJugadores
             cbJugador4.Checked = False
             txtJugador4.Enabled = False
         End If
+        lector.Close()
 
     End Sub
 

@@ -66,6 +66,7 @@ Public Class frmOpciones
 
         ' The stored round count must lie between 1 and 10, or setting Value throws.
         nNumeroPartidas.Value = CInt(leerResultados.Item("rondas"))
+        leerResultados.Close()
 
     End Sub
 

@@ -55,37 +55,37 @@ Partial Public Class frmPrincipal
             lbl10.Visible = True
             pPic10.BorderStyle = BorderStyle.FixedSingle
         End If
-        If lbl10.Text <> "" Then
-            lbl10.Visible = True
+        If lbl11.Text <> "" Then
+            lbl11.Visible = True
             pPic11.BorderStyle = BorderStyle.FixedSingle
         End If
         If lbl11.Text <> "" Then
             lbl11.Visible = True
-            pPic12.BorderStyle = BorderStyle.FixedSingle
+            pPic11.BorderStyle = BorderStyle.FixedSingle
         End If
         If lbl12.Text <> "" Then
             lbl12.Visible = True
-            pPic13.BorderStyle = BorderStyle.FixedSingle
+            pPic12.BorderStyle = BorderStyle.FixedSingle
         End If
         If lbl13.Text <> "" Then
             lbl13.Visible = True
-            pPic14.BorderStyle = BorderStyle.FixedSingle
+            pPic13.BorderStyle = BorderStyle.FixedSingle
         End If
         If lbl14.Text <> "" Then
             lbl14.Visible = True
-            pPic15.BorderStyle = BorderStyle.FixedSingle
+            pPic14.BorderStyle = BorderStyle.FixedSingle
         End If
         If lbl15.Text <> "" Then
             lbl15.Visible = True
-            pPic16.BorderStyle = BorderStyle.FixedSingle
+            pPic15.BorderStyle = BorderStyle.FixedSingle
         End If
         If lbl16.Text <> "" Then
             lbl16.Visible = True
-            pPic17.BorderStyle = BorderStyle.FixedSingle
+            pPic16.BorderStyle = BorderStyle.FixedSingle
         End If
         If lbl17.Text <> "" Then
             lbl17.Visible = True
-            pPic18.BorderStyle = BorderStyle.FixedSingle
+            pPic17.BorderStyle = BorderStyle.FixedSingle
         End If
         If lbl18.Text <> "" Then
             lbl18.Visible = True
@@ -480,6 +480,7 @@ Partial Public Class frmPrincipal
 
         rs.Read()
         Dim nMaximoRondas As Integer = rs("rondas")
+        rs.Close()
 
         Return nMaximoRondas
 

@@ -45,12 +45,12 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             ' Play returns without waiting for the sound to end, so this sleep is what spaces the
-            ' reveals apart. It runs on the UI thread, which handles no input or repainting
-            ' meanwhile. Three matching tiles hold the form for 3 x 700 = 2100 ms.
+            ' reveals apart. It runs on the UI thread, which handles no input meanwhile. Three
+            ' matching tiles hold the form for 3 x 700 = 2100 ms.
             Threading.Thread.Sleep(nPausa)
             ' nLetrasAcertadas keeps adding up across calls, while aLetras starts empty on each
-            ' call.
-            lbl1.Visible = True : nLetrasAcertadas += 1
+            ' call. Refresh paints the tile at once, so the tiles appear one by one.
+            lbl1.Visible = True : nLetrasAcertadas += 1 : lbl1.Refresh()
         End If
 
         If lbl2.Text = cLetra Then
@@ -60,7 +60,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl2.Visible = True : nLetrasAcertadas += 1
+            lbl2.Visible = True : nLetrasAcertadas += 1 : lbl2.Refresh()
         End If
 
         If lbl3.Text = cLetra Then
@@ -70,7 +70,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl3.Visible = True : nLetrasAcertadas += 1
+            lbl3.Visible = True : nLetrasAcertadas += 1 : lbl3.Refresh()
         End If
 
         If lbl4.Text = cLetra Then
@@ -80,7 +80,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl4.Visible = True : nLetrasAcertadas += 1
+            lbl4.Visible = True : nLetrasAcertadas += 1 : lbl4.Refresh()
         End If
 
         If lbl5.Text = cLetra Then
@@ -90,7 +90,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl5.Visible = True : nLetrasAcertadas += 1
+            lbl5.Visible = True : nLetrasAcertadas += 1 : lbl5.Refresh()
         End If
 
         If lbl6.Text = cLetra Then
@@ -100,7 +100,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl6.Visible = True : nLetrasAcertadas += 1
+            lbl6.Visible = True : nLetrasAcertadas += 1 : lbl6.Refresh()
         End If
 
         If lbl7.Text = cLetra Then
@@ -110,7 +110,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl7.Visible = True : nLetrasAcertadas += 1
+            lbl7.Visible = True : nLetrasAcertadas += 1 : lbl7.Refresh()
         End If
 
         If lbl8.Text = cLetra Then
@@ -120,7 +120,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl8.Visible = True : nLetrasAcertadas += 1
+            lbl8.Visible = True : nLetrasAcertadas += 1 : lbl8.Refresh()
         End If
 
         If lbl9.Text = cLetra Then
@@ -130,7 +130,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl9.Visible = True : nLetrasAcertadas += 1
+            lbl9.Visible = True : nLetrasAcertadas += 1 : lbl9.Refresh()
         End If
 
         If lbl10.Text = cLetra Then
@@ -140,7 +140,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl10.Visible = True : nLetrasAcertadas += 1
+            lbl10.Visible = True : nLetrasAcertadas += 1 : lbl10.Refresh()
         End If
 
         If lbl11.Text = cLetra Then
@@ -150,7 +150,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl11.Visible = True : nLetrasAcertadas += 1
+            lbl11.Visible = True : nLetrasAcertadas += 1 : lbl11.Refresh()
         End If
 
         If lbl12.Text = cLetra Then
@@ -160,7 +160,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl12.Visible = True : nLetrasAcertadas += 1
+            lbl12.Visible = True : nLetrasAcertadas += 1 : lbl12.Refresh()
         End If
 
         If lbl13.Text = cLetra Then
@@ -170,7 +170,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl13.Visible = True : nLetrasAcertadas += 1
+            lbl13.Visible = True : nLetrasAcertadas += 1 : lbl13.Refresh()
         End If
 
         If lbl14.Text = cLetra Then
@@ -180,7 +180,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl14.Visible = True : nLetrasAcertadas += 1
+            lbl14.Visible = True : nLetrasAcertadas += 1 : lbl14.Refresh()
         End If
 
         If lbl15.Text = cLetra Then
@@ -190,7 +190,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl15.Visible = True : nLetrasAcertadas += 1
+            lbl15.Visible = True : nLetrasAcertadas += 1 : lbl15.Refresh()
         End If
 
         If lbl16.Text = cLetra Then
@@ -200,7 +200,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl16.Visible = True : nLetrasAcertadas += 1
+            lbl16.Visible = True : nLetrasAcertadas += 1 : lbl16.Refresh()
         End If
 
         If lbl17.Text = cLetra Then
@@ -210,7 +210,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl17.Visible = True : nLetrasAcertadas += 1
+            lbl17.Visible = True : nLetrasAcertadas += 1 : lbl17.Refresh()
         End If
 
         If lbl18.Text = cLetra Then
@@ -220,7 +220,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl18.Visible = True : nLetrasAcertadas += 1
+            lbl18.Visible = True : nLetrasAcertadas += 1 : lbl18.Refresh()
         End If
 
         If lbl19.Text = cLetra Then
@@ -230,7 +230,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl19.Visible = True : nLetrasAcertadas += 1
+            lbl19.Visible = True : nLetrasAcertadas += 1 : lbl19.Refresh()
         End If
 
         If lbl20.Text = cLetra Then
@@ -240,7 +240,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl20.Visible = True : nLetrasAcertadas += 1
+            lbl20.Visible = True : nLetrasAcertadas += 1 : lbl20.Refresh()
         End If
 
         If lbl21.Text = cLetra Then
@@ -250,7 +250,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl21.Visible = True : nLetrasAcertadas += 1
+            lbl21.Visible = True : nLetrasAcertadas += 1 : lbl21.Refresh()
         End If
 
         If lbl22.Text = cLetra Then
@@ -260,7 +260,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl22.Visible = True : nLetrasAcertadas += 1
+            lbl22.Visible = True : nLetrasAcertadas += 1 : lbl22.Refresh()
         End If
 
         If lbl23.Text = cLetra Then
@@ -270,7 +270,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl23.Visible = True : nLetrasAcertadas += 1
+            lbl23.Visible = True : nLetrasAcertadas += 1 : lbl23.Refresh()
         End If
 
         If lbl24.Text = cLetra Then
@@ -280,7 +280,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl24.Visible = True : nLetrasAcertadas += 1
+            lbl24.Visible = True : nLetrasAcertadas += 1 : lbl24.Refresh()
         End If
 
         If lbl25.Text = cLetra Then
@@ -290,7 +290,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl25.Visible = True : nLetrasAcertadas += 1
+            lbl25.Visible = True : nLetrasAcertadas += 1 : lbl25.Refresh()
         End If
 
         If lbl26.Text = cLetra Then
@@ -300,7 +300,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl26.Visible = True : nLetrasAcertadas += 1
+            lbl26.Visible = True : nLetrasAcertadas += 1 : lbl26.Refresh()
         End If
 
         If lbl27.Text = cLetra Then
@@ -310,7 +310,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl27.Visible = True : nLetrasAcertadas += 1
+            lbl27.Visible = True : nLetrasAcertadas += 1 : lbl27.Refresh()
         End If
 
         If lbl28.Text = cLetra Then
@@ -320,7 +320,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl28.Visible = True : nLetrasAcertadas += 1
+            lbl28.Visible = True : nLetrasAcertadas += 1 : lbl28.Refresh()
         End If
 
         If lbl29.Text = cLetra Then
@@ -330,7 +330,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl29.Visible = True : nLetrasAcertadas += 1
+            lbl29.Visible = True : nLetrasAcertadas += 1 : lbl29.Refresh()
         End If
 
         If lbl30.Text = cLetra Then
@@ -340,7 +340,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl30.Visible = True : nLetrasAcertadas += 1
+            lbl30.Visible = True : nLetrasAcertadas += 1 : lbl30.Refresh()
         End If
 
         If lbl31.Text = cLetra Then
@@ -350,7 +350,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl31.Visible = True : nLetrasAcertadas += 1
+            lbl31.Visible = True : nLetrasAcertadas += 1 : lbl31.Refresh()
         End If
 
         If lbl32.Text = cLetra Then
@@ -360,7 +360,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl32.Visible = True : nLetrasAcertadas += 1
+            lbl32.Visible = True : nLetrasAcertadas += 1 : lbl32.Refresh()
         End If
 
         If lbl33.Text = cLetra Then
@@ -370,7 +370,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl33.Visible = True : nLetrasAcertadas += 1
+            lbl33.Visible = True : nLetrasAcertadas += 1 : lbl33.Refresh()
         End If
 
         If lbl34.Text = cLetra Then
@@ -380,7 +380,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl34.Visible = True : nLetrasAcertadas += 1
+            lbl34.Visible = True : nLetrasAcertadas += 1 : lbl34.Refresh()
         End If
 
         If lbl35.Text = cLetra Then
@@ -390,7 +390,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl35.Visible = True : nLetrasAcertadas += 1
+            lbl35.Visible = True : nLetrasAcertadas += 1 : lbl35.Refresh()
         End If
 
         If lbl36.Text = cLetra Then
@@ -400,7 +400,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl36.Visible = True : nLetrasAcertadas += 1
+            lbl36.Visible = True : nLetrasAcertadas += 1 : lbl36.Refresh()
         End If
 
         If lbl37.Text = cLetra Then
@@ -410,7 +410,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl37.Visible = True : nLetrasAcertadas += 1
+            lbl37.Visible = True : nLetrasAcertadas += 1 : lbl37.Refresh()
         End If
 
         If lbl38.Text = cLetra Then
@@ -420,7 +420,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl38.Visible = True : nLetrasAcertadas += 1
+            lbl38.Visible = True : nLetrasAcertadas += 1 : lbl38.Refresh()
         End If
 
         If lbl39.Text = cLetra Then
@@ -430,7 +430,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl39.Visible = True : nLetrasAcertadas += 1
+            lbl39.Visible = True : nLetrasAcertadas += 1 : lbl39.Refresh()
         End If
 
         If lbl40.Text = cLetra Then
@@ -440,7 +440,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl40.Visible = True : nLetrasAcertadas += 1
+            lbl40.Visible = True : nLetrasAcertadas += 1 : lbl40.Refresh()
         End If
 
         If lbl41.Text = cLetra Then
@@ -450,7 +450,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl41.Visible = True : nLetrasAcertadas += 1
+            lbl41.Visible = True : nLetrasAcertadas += 1 : lbl41.Refresh()
         End If
 
         If lbl42.Text = cLetra Then
@@ -460,7 +460,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl42.Visible = True : nLetrasAcertadas += 1
+            lbl42.Visible = True : nLetrasAcertadas += 1 : lbl42.Refresh()
         End If
 
         If lbl43.Text = cLetra Then
@@ -470,7 +470,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl43.Visible = True : nLetrasAcertadas += 1
+            lbl43.Visible = True : nLetrasAcertadas += 1 : lbl43.Refresh()
         End If
 
         If lbl44.Text = cLetra Then
@@ -480,7 +480,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl44.Visible = True : nLetrasAcertadas += 1
+            lbl44.Visible = True : nLetrasAcertadas += 1 : lbl44.Refresh()
         End If
 
         If lbl45.Text = cLetra Then
@@ -490,7 +490,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl45.Visible = True : nLetrasAcertadas += 1
+            lbl45.Visible = True : nLetrasAcertadas += 1 : lbl45.Refresh()
         End If
 
         If lbl46.Text = cLetra Then
@@ -500,7 +500,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl46.Visible = True : nLetrasAcertadas += 1
+            lbl46.Visible = True : nLetrasAcertadas += 1 : lbl46.Refresh()
         End If
 
         If lbl47.Text = cLetra Then
@@ -510,7 +510,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl47.Visible = True : nLetrasAcertadas += 1
+            lbl47.Visible = True : nLetrasAcertadas += 1 : lbl47.Refresh()
         End If
 
         If lbl48.Text = cLetra Then
@@ -520,7 +520,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl48.Visible = True : nLetrasAcertadas += 1
+            lbl48.Visible = True : nLetrasAcertadas += 1 : lbl48.Refresh()
         End If
 
         If lbl49.Text = cLetra Then
@@ -530,7 +530,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl49.Visible = True : nLetrasAcertadas += 1
+            lbl49.Visible = True : nLetrasAcertadas += 1 : lbl49.Refresh()
         End If
 
         If lbl50.Text = cLetra Then
@@ -540,7 +540,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl50.Visible = True : nLetrasAcertadas += 1
+            lbl50.Visible = True : nLetrasAcertadas += 1 : lbl50.Refresh()
         End If
 
         If lbl51.Text = cLetra Then
@@ -550,7 +550,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl51.Visible = True : nLetrasAcertadas += 1
+            lbl51.Visible = True : nLetrasAcertadas += 1 : lbl51.Refresh()
         End If
 
         If lbl52.Text = cLetra Then
@@ -560,7 +560,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl52.Visible = True : nLetrasAcertadas += 1
+            lbl52.Visible = True : nLetrasAcertadas += 1 : lbl52.Refresh()
         End If
 
         If lbl53.Text = cLetra Then
@@ -570,7 +570,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl53.Visible = True : nLetrasAcertadas += 1
+            lbl53.Visible = True : nLetrasAcertadas += 1 : lbl53.Refresh()
         End If
 
         If lbl54.Text = cLetra Then
@@ -580,7 +580,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl54.Visible = True : nLetrasAcertadas += 1
+            lbl54.Visible = True : nLetrasAcertadas += 1 : lbl54.Refresh()
         End If
 
         If lbl55.Text = cLetra Then
@@ -590,7 +590,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl55.Visible = True : nLetrasAcertadas += 1
+            lbl55.Visible = True : nLetrasAcertadas += 1 : lbl55.Refresh()
         End If
 
         If lbl56.Text = cLetra Then
@@ -600,7 +600,7 @@ Partial Public Class frmPrincipal
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
             Threading.Thread.Sleep(nPausa)
-            lbl56.Visible = True : nLetrasAcertadas += 1
+            lbl56.Visible = True : nLetrasAcertadas += 1 : lbl56.Refresh()
         End If
 
         btnSortear.Enabled = True

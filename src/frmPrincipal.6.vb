@@ -271,6 +271,7 @@ Partial Public Class frmPrincipal
 
         'almacena el máximo de rondas del juego
         nMaximoRondas = CInt(dr("rondas"))
+        dr.Close()
         'inicializa el primer fichero de la caja de paneles, para que sea siempre el mismo. El azar es cuando se inicia el juego.
         cFicheros(0, 1) = CStr(1)
     End Sub
@@ -324,7 +325,7 @@ Partial Public Class frmPrincipal
             lblInformacion2.Visible = True
             If bSonido Then My.Computer.Audio.Play(cSonidoAcierto) 'Saca el tipo de sonido según el fichero de Opciones
             lblInformacion2.Text = "Enhorabuena. Tiene un turno extra. (sólo puede tener uno como máximo)"
-            lblInformacion2.Text = TipoPanel()
+            tInformacion2.Enabled = True
             lblTurnoExtra.Visible = True
             ' This is a Boolean, so a second extra-turn draw does not stack. The player still
             ' holds only one.

@@ -44,7 +44,7 @@ Public Class frmReglas
 
         ' Focus goes to the close button so Enter closes the window (it is also the AcceptButton)
         ' instead of placing a caret in the text box.
-        btnCerrar.Focus()
+        btnCerrar.Select()
     End Sub
 
     Private Sub btnCerrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCerrar.Click

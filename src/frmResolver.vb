@@ -42,7 +42,8 @@ Public Class frmResolver
         ' aRecuadrosActivos(0) is the lowest-numbered hidden box because EscribirLetras adds boxes
         ' in ascending order. The list must not be empty: if the main form has no hidden letter,
         ' index 0 throws ArgumentOutOfRangeException.
-        Foco(aRecuadrosActivos(0))  'inicializa el foco en el primer recuadro
+        ' Focus can fail before the form is visible; ActiveControl takes effect when it shows.
+        Me.ActiveControl = Me.Controls.Find("txt" & aRecuadrosActivos(0), True)(0)  'inicializa el foco en el primer recuadro
     End Sub
 
     ''' <summary>
@@ -923,7 +924,7 @@ Public Class frmResolver
     ''' <summary>
     ''' tReloj starts once the message box is dismissed. While the box is open this form is
     ''' disabled, and under Mono a disabled form ignores Close, so a Tick then would leave it open
-    ''' for good. With the designer interval of 20 ms, Tick closes the form just after the box.
+    ''' for good. With the designer interval of 20 ms, Tick shows the message just after the box.
     ''' </summary>
     Private Sub PanelNoResuelto()
         'el panel no está resuelto correctamente. Pierde el turno.
@@ -934,17 +935,18 @@ Public Class frmResolver
     End Sub
 
     ''' <summary>
-    ''' Does all its work in one call. It disables the timer, so it runs once per failed attempt,
-    ''' and it ends by closing the form.
+    ''' The first tick shows the message and sets the interval to 4 s; the next one hides it,
+    ''' disables the timer and closes the form.
     ''' </summary>
     Private Sub tReloj_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tReloj.Tick
-        If tReloj.Enabled = True Then
+        If tReloj.Interval <> 4000 Then
             tReloj.Interval = 4000
             ' pPanelNoResuelto was added first to pPanel's Controls, so it is at the top of the
             ' z-order. When shown, it covers part of rows two and three of the grid.
             pPanelNoResuelto.Visible = True
             lblInformacion.Visible = True
             lblInformacion.Text = "Lo sentimos, el texto introducido no es la respuesta del panel."
+        Else
             tReloj.Enabled = False
             pPanelNoResuelto.Visible = False
             Me.Close()

@@ -1,7 +1,7 @@
 ' Stand-in for the Jet OLE DB provider, which Mono does not implement ("OleDb is not
 ' implemented"). Only the members that Access.Access calls are here. The connection string's
 ' Data Source file is kept as an SQLite database through Mono.Data.Sqlite. A reader takes its
-' rows at once and lets the file go, since the callers never close their readers.
+' rows at once and lets the file go, so Close only ends the reading.
 Imports System.Collections.Generic
 Imports Mono.Data.Sqlite
 
@@ -97,6 +97,10 @@ Namespace System.Data.OleDb
             nFila += 1
             Return nFila < aFilas.Count
         End Function
+
+        Public Sub Close()
+            nFila = aFilas.Count
+        End Sub
 
         Default Public ReadOnly Property Item(ByVal columna As String) As Object
             Get

@@ -63,7 +63,10 @@ Public Class PartidaTests
     Public Sub ConsonanteAciertaPuntuaYFallaPasandoElTurnoAlSiguienteAsiento()
         Dim t As frmPrincipal = Partida("TOMAR EL PELO", "Ana", Nothing, "Eva")
         Sortear(t, 0)
+        Dim bUnaAUna As Boolean = False
+        AddHandler Casilla(t, 8).Paint, Sub() bUnaAUna = bUnaAUna OrElse Not Casilla(t, 12).Visible
         t.btnL.PerformClick()
+        Assert.True(bUnaAUna, "La primera L se dibuja antes de destapar la segunda.")
         Assert.True(Casilla(t, 8).Visible AndAlso Casilla(t, 12).Visible)
         Assert.False(Casilla(t, 1).Visible)
         Assert.Equal("600", t.lblPuntosPanel1.Text)

@@ -51,7 +51,10 @@ Public Class VentanasTests
         Dim f As New frmInsertarPanel
         f.Show()
         f.rbFrases.Checked = True
-        Teclear(f.txtTexto, "dar 2 la lata")
+        Teclear(f.txtTexto, "dar 2 lata")
+        ' An accented capital becomes its plain vowel at the caret, which then stands after it.
+        f.txtTexto.SelectionStart = 5
+        Teclear(f.txtTexto, "lÁ ")
         Assert.Equal("DAR  LA LATA", f.txtTexto.Text)
         Assert.Equal("Número de caractéres usados: 12", f.lblCaracteres.Text)
         Respuestas.Caja()
