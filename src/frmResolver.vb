@@ -42,8 +42,7 @@ Public Class frmResolver
         ' aRecuadrosActivos(0) is the lowest-numbered hidden box because EscribirLetras adds boxes
         ' in ascending order. The list must not be empty: if the main form has no hidden letter,
         ' index 0 throws ArgumentOutOfRangeException.
-        ' Focus can fail before the form is visible; ActiveControl takes effect when it shows.
-        Me.ActiveControl = Me.Controls.Find("txt" & aRecuadrosActivos(0), True)(0)  'inicializa el foco en el primer recuadro
+        Foco(aRecuadrosActivos(0))  'inicializa el foco en el primer recuadro
     End Sub
 
     ''' <summary>
@@ -955,122 +954,123 @@ Public Class frmResolver
 
     ''' <summary>
     ''' Maps a box number from 1 to 56 to its TextBox. Any other number changes nothing. Disabled
-    ''' boxes cannot take focus, but the list only holds enabled ones.
+    ''' boxes cannot take focus, but the list only holds enabled ones. Select, unlike Focus, also
+    ''' works from Load, before the form is visible: the box gets the focus when the form shows.
     ''' </summary>
     Private Sub Foco(ByVal nNumeroRecuadro As Integer)
         'le da el foco al recuadro que recibe de parámetro
         If nNumeroRecuadro = 1 Then
-            txt1.Focus()
+            txt1.Select()
         ElseIf nNumeroRecuadro = 2 Then
-            txt2.Focus()
+            txt2.Select()
         ElseIf nNumeroRecuadro = 3 Then
-            txt3.Focus()
+            txt3.Select()
         ElseIf nNumeroRecuadro = 4 Then
-            txt4.Focus()
+            txt4.Select()
         ElseIf nNumeroRecuadro = 5 Then
-            txt5.Focus()
+            txt5.Select()
         ElseIf nNumeroRecuadro = 6 Then
-            txt6.Focus()
+            txt6.Select()
         ElseIf nNumeroRecuadro = 7 Then
-            txt7.Focus()
+            txt7.Select()
         ElseIf nNumeroRecuadro = 8 Then
-            txt8.Focus()
+            txt8.Select()
         ElseIf nNumeroRecuadro = 9 Then
-            txt9.Focus()
+            txt9.Select()
         ElseIf nNumeroRecuadro = 10 Then
-            txt10.Focus()
+            txt10.Select()
         ElseIf nNumeroRecuadro = 11 Then
-            txt11.Focus()
+            txt11.Select()
         ElseIf nNumeroRecuadro = 12 Then
-            txt12.Focus()
+            txt12.Select()
         ElseIf nNumeroRecuadro = 13 Then
-            txt13.Focus()
+            txt13.Select()
         ElseIf nNumeroRecuadro = 14 Then
-            txt14.Focus()
+            txt14.Select()
         ElseIf nNumeroRecuadro = 15 Then
-            txt15.Focus()
+            txt15.Select()
         ElseIf nNumeroRecuadro = 16 Then
-            txt16.Focus()
+            txt16.Select()
         ElseIf nNumeroRecuadro = 17 Then
-            txt17.Focus()
+            txt17.Select()
         ElseIf nNumeroRecuadro = 18 Then
-            txt18.Focus()
+            txt18.Select()
         ElseIf nNumeroRecuadro = 19 Then
-            txt19.Focus()
+            txt19.Select()
         ElseIf nNumeroRecuadro = 20 Then
-            txt20.Focus()
+            txt20.Select()
         ElseIf nNumeroRecuadro = 21 Then
-            txt21.Focus()
+            txt21.Select()
         ElseIf nNumeroRecuadro = 22 Then
-            txt22.Focus()
+            txt22.Select()
         ElseIf nNumeroRecuadro = 23 Then
-            txt23.Focus()
+            txt23.Select()
         ElseIf nNumeroRecuadro = 24 Then
-            txt24.Focus()
+            txt24.Select()
         ElseIf nNumeroRecuadro = 25 Then
-            txt25.Focus()
+            txt25.Select()
         ElseIf nNumeroRecuadro = 26 Then
-            txt26.Focus()
+            txt26.Select()
         ElseIf nNumeroRecuadro = 27 Then
-            txt27.Focus()
+            txt27.Select()
         ElseIf nNumeroRecuadro = 28 Then
-            txt28.Focus()
+            txt28.Select()
         ElseIf nNumeroRecuadro = 29 Then
-            txt29.Focus()
+            txt29.Select()
         ElseIf nNumeroRecuadro = 30 Then
-            txt30.Focus()
+            txt30.Select()
         ElseIf nNumeroRecuadro = 31 Then
-            txt31.Focus()
+            txt31.Select()
         ElseIf nNumeroRecuadro = 32 Then
-            txt32.Focus()
+            txt32.Select()
         ElseIf nNumeroRecuadro = 33 Then
-            txt33.Focus()
+            txt33.Select()
         ElseIf nNumeroRecuadro = 34 Then
-            txt34.Focus()
+            txt34.Select()
         ElseIf nNumeroRecuadro = 35 Then
-            txt35.Focus()
+            txt35.Select()
         ElseIf nNumeroRecuadro = 36 Then
-            txt36.Focus()
+            txt36.Select()
         ElseIf nNumeroRecuadro = 37 Then
-            txt37.Focus()
+            txt37.Select()
         ElseIf nNumeroRecuadro = 38 Then
-            txt38.Focus()
+            txt38.Select()
         ElseIf nNumeroRecuadro = 39 Then
-            txt39.Focus()
+            txt39.Select()
         ElseIf nNumeroRecuadro = 40 Then
-            txt40.Focus()
+            txt40.Select()
         ElseIf nNumeroRecuadro = 41 Then
-            txt41.Focus()
+            txt41.Select()
         ElseIf nNumeroRecuadro = 42 Then
-            txt42.Focus()
+            txt42.Select()
         ElseIf nNumeroRecuadro = 43 Then
-            txt43.Focus()
+            txt43.Select()
         ElseIf nNumeroRecuadro = 44 Then
-            txt44.Focus()
+            txt44.Select()
         ElseIf nNumeroRecuadro = 45 Then
-            txt45.Focus()
+            txt45.Select()
         ElseIf nNumeroRecuadro = 46 Then
-            txt46.Focus()
+            txt46.Select()
         ElseIf nNumeroRecuadro = 47 Then
-            txt47.Focus()
+            txt47.Select()
         ElseIf nNumeroRecuadro = 48 Then
-            txt48.Focus()
+            txt48.Select()
         ElseIf nNumeroRecuadro = 49 Then
-            txt49.Focus()
+            txt49.Select()
         ElseIf nNumeroRecuadro = 50 Then
-            txt50.Focus()
+            txt50.Select()
         ElseIf nNumeroRecuadro = 51 Then
-            txt51.Focus()
+            txt51.Select()
         ElseIf nNumeroRecuadro = 52 Then
-            txt52.Focus()
+            txt52.Select()
         ElseIf nNumeroRecuadro = 53 Then
-            txt53.Focus()
+            txt53.Select()
         ElseIf nNumeroRecuadro = 54 Then
-            txt54.Focus()
+            txt54.Select()
         ElseIf nNumeroRecuadro = 55 Then
-            txt55.Focus()
+            txt55.Select()
         ElseIf nNumeroRecuadro = 56 Then
-            txt56.Focus()
+            txt56.Select()
         End If
     End Sub
 
