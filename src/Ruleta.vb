@@ -126,7 +126,7 @@ Module Ruleta
 #Region "Procedimiento Dibujar"
   ' Procedimiento principal, dibuja una ruleta con un puntero que gira.
 
-  Public Sub Dibujar(ByVal pPicTureBox As PictureBox, _
+  Public Sub Dibujar(ByVal pPictureBox As PictureBox, _
                      ByVal nDiametro As Integer, _
                      ByVal nCentrado As PosicionReferenciaCentral, _
                      ByVal nGradosEntreCirculos As GradosEntreCirculos, _
@@ -153,7 +153,7 @@ Module Ruleta
 
 #Region "Declaraciones de variables"
 
-    Dim aPuntoCentral As ArrayList = PuntoCentral(nCentrado, pPicTureBox) ' Guarda las coordenadas del centro
+    Dim aPuntoCentral As ArrayList = PuntoCentral(nCentrado, pPictureBox) ' Guarda las coordenadas del centro
     ' The ArrayList holds Doubles from Width / 2, and the conversion to Integer rounds to even, so
     ' a width of 301 gives 150.
     Dim nCentrox As Integer = aPuntoCentral.Item(0) ' Coordenada X
@@ -165,7 +165,7 @@ Module Ruleta
     Dim Cy As Integer                               ' Coordenada Y
     Dim nDistanciaCentro As Integer                 ' Distancia al centro
     Dim nPosInicial As Integer                      ' Posicion inicial de los textos y circulos de color
-    Dim nCirculos As Integer                        ' Cantidad de circulos en la ruleta '360/GradosEntreCirculos
+    Dim nAnguloEntreCirculos As Integer             ' Ángulo entre los circulos de la ruleta '360/GradosEntreCirculos
     ' Bounds 0 to 2, so it holds three points, one for each corner of the triangle.
     Dim puntos(2) As Point                         ' Almacena las coordenadas del puntero
 #End Region
@@ -176,12 +176,12 @@ Module Ruleta
     fuenteTexto = New Font("Ravie", nTamañoTexto, FontStyle.Bold, GraphicsUnit.Pixel)  ' Tipo de letra que utilizaremos.
     drawFormat = New StringFormat           ' Declaramos el formato con el que dibujaremos
     nUltimoGiro = nGirar       ' Guardamos el valor del giro antes de actualizarlo
-    grafGrafico = pPicTureBox.CreateGraphics
-    ' This is the angle between circles, not a count: 12 circles give 360 / 12 = 30 degrees.
-    nCirculos = 360 / nGradosEntreCirculos  ' Calculamos el número de circulos a rellenar
+    grafGrafico = pPictureBox.CreateGraphics
+    ' nGradosEntreCirculos is a count of circles: 12 circles give 360 / 12 = 30 degrees.
+    nAnguloEntreCirculos = 360 / nGradosEntreCirculos  ' Calculamos el ángulo entre los circulos
     nPosInicial = 0                         ' iniciamos el punto donde se van a comenzar a dibujar los circulos
     nGradosCirculos = nGradosEntreCirculos
-    nDistanciaCentro = CalcularDistanciaAlCentro(pPicTureBox, nDistanciaAlCentro)
+    nDistanciaCentro = CalcularDistanciaAlCentro(pPictureBox, nDistanciaAlCentro)
     drawFormat.Alignment = StringAlignment.Center
 
     ' With Step equal to nGirar the loop draws only two frames, at 0 and at nGirar, so the wheel
@@ -198,18 +198,17 @@ Module Ruleta
       If bDejarRastro = 0 Then
         ' Refresh erases the previous frame. With DejarRastro.Si every frame stays on screen and
         ' leaves a trail.
-        pPicTureBox.Refresh()
+        pPictureBox.Refresh()
       End If
 
       ' Dibujamos los dos círculos exteriores
-      grafGrafico.FillEllipse(cColorRellenoCirExterno, 0, 0, pPicTureBox.Size.Width, pPicTureBox.Size.Height)
-      grafGrafico.DrawEllipse(cColorCirExterno, 0, 0, pPicTureBox.Size.Width, pPicTureBox.Size.Height)
+      grafGrafico.FillEllipse(cColorRellenoCirExterno, 0, 0, pPictureBox.Size.Width, pPictureBox.Size.Height)
+      grafGrafico.DrawEllipse(cColorCirExterno, 0, 0, pPictureBox.Size.Width, pPictureBox.Size.Height)
 
       ' **************************** Dibujamos los círculos con los colores que queramos y con los textos
 
       nPosInicial = 0
-      ' Angulo is the circle number, from 1 to the number of circles.
-      For Angulo = 1 To nGradosEntreCirculos
+      For nCirculo = 1 To nGradosEntreCirculos
         ' Calculos de las coordenadas
         If bSentidoRotacion = SentidoRotacion.Rotar_Derecha Then
           ' Right: at 0 degrees the circle is left of the centre and moves up, which is clockwise
@@ -232,32 +231,32 @@ Module Ruleta
         ' Dibujamos los circulos con color y texto
         grafGrafico.DrawEllipse(Pens.Transparent, CSng(nCentrox - nDiametro / 2 - Cx), CSng(nCentroY - nDiametro / 2 - Cy), nDiametro, nDiametro) ' Dibujamos Circulo
         ' If there are fewer colours than circles, the extra circles get the last colour.
-        grafGrafico.FillEllipse(ColoresCirculos(Angulo - 1), CSng(nCentrox - nDiametro / 2 - Cx), CSng(nCentroY - nDiametro / 2 - Cy), nDiametro, nDiametro) ' Rellenamos con color
+        grafGrafico.FillEllipse(ColoresCirculos(nCirculo - 1), CSng(nCentrox - nDiametro / 2 - Cx), CSng(nCentroY - nDiametro / 2 - Cy), nDiametro, nDiametro) ' Rellenamos con color
         ' The top-left corner of the text is placed 20 px left of and 10 px above the circle
         ' centre.
-        grafGrafico.DrawString(TextoCirculos(Angulo - 1), fuenteTexto, cColorTexto, nCentrox - ((Cx) + 20), nCentroY - ((Cy) + 10)) '  y finalmente añadimos el texto
+        grafGrafico.DrawString(TextoCirculos(nCirculo - 1), fuenteTexto, cColorTexto, nCentrox - ((Cx) + 20), nCentroY - ((Cy) + 10)) '  y finalmente añadimos el texto
 
         ' Each circle is one step further round: with 12 circles the offsets are 0, 30, 60 … 330.
-        nPosInicial = nPosInicial + nCirculos
+        nPosInicial = nPosInicial + nAnguloEntreCirculos
       Next
 
       ' Dibujamos el circulo interior con el color deseado. 
-      grafGrafico.FillEllipse(cColorRellenoCirInterno, CSng(pPicTureBox.Size.Width / 2 - nTamañoCirculoInterior / 2), CSng(pPicTureBox.Size.Height / 2 - nTamañoCirculoInterior / 2), nTamañoCirculoInterior, nTamañoCirculoInterior)
-      grafGrafico.DrawEllipse(cColorCirInterno, CSng(pPicTureBox.Size.Width / 2 - nTamañoCirculoInterior / 2), CSng(pPicTureBox.Size.Height / 2 - nTamañoCirculoInterior / 2), nTamañoCirculoInterior, nTamañoCirculoInterior)
+      grafGrafico.FillEllipse(cColorRellenoCirInterno, CSng(pPictureBox.Size.Width / 2 - nTamañoCirculoInterior / 2), CSng(pPictureBox.Size.Height / 2 - nTamañoCirculoInterior / 2), nTamañoCirculoInterior, nTamañoCirculoInterior)
+      grafGrafico.DrawEllipse(cColorCirInterno, CSng(pPictureBox.Size.Width / 2 - nTamañoCirculoInterior / 2), CSng(pPictureBox.Size.Height / 2 - nTamañoCirculoInterior / 2), nTamañoCirculoInterior, nTamañoCirculoInterior)
 
       ' Dibujamos el Puntero necesario para el juego
       ' si es la ruleta de la suerte, este será el background. Pero se recomienda que no sea visible que no ensucie.
-      puntos(0).X = pPicTureBox.Size.Width / 2
+      puntos(0).X = pPictureBox.Size.Width / 2
       ' The pointer sits at the bottom centre whatever nCentrado is. With a height of 300 and
       ' TamañoPuntero 30, the tip is at y = 270.
-      puntos(0).Y = pPicTureBox.Size.Height - nTamañoPuntero
+      puntos(0).Y = pPictureBox.Size.Height - nTamañoPuntero
 
-      puntos(1).X = pPicTureBox.Size.Width / 2 - 20
+      puntos(1).X = pPictureBox.Size.Width / 2 - 20
       ' The base is 40 px wide and sits 5 px above the bottom edge.
-      puntos(1).Y = pPicTureBox.Size.Height - 5
+      puntos(1).Y = pPictureBox.Size.Height - 5
 
-      puntos(2).X = pPicTureBox.Size.Width / 2 + 20
-      puntos(2).Y = pPicTureBox.Size.Height - 5
+      puntos(2).X = pPictureBox.Size.Width / 2 + 20
+      puntos(2).Y = pPictureBox.Size.Height - 5
 
       grafGrafico.DrawPolygon(Pens.Black, puntos)
       grafGrafico.FillPolygon(cColorPuntero, puntos)
@@ -515,7 +514,7 @@ Module Ruleta
 
 #Region "calcularPosicion del color de rellenar"
 
-  Private Sub CalcularColorTexNuevoIncicio(ByVal nGradosEntreCirculos As GradosEntreCirculos, ByVal nGirar As Girar)
+  Private Sub CalcularColorTexNuevoInicio(ByVal nGradosEntreCirculos As GradosEntreCirculos, ByVal nGirar As Girar)
     ' Calculamos el texto que hay que mostrar
     ' y el color que hay que poner
     Dim Angulo As Integer = 0

@@ -29,7 +29,7 @@ Partial Class frmOpciones
         Me.cbCitas = New System.Windows.Forms.CheckBox
         Me.btnCerrar = New System.Windows.Forms.Button
         Me.btnAceptar = New System.Windows.Forms.Button
-        Me.nNumeroPartidas = New System.Windows.Forms.NumericUpDown
+        Me.nNumeroRondas = New System.Windows.Forms.NumericUpDown
         Me.txtPuntosNecesariosVocal = New System.Windows.Forms.TextBox
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
         Me.GroupBox3 = New System.Windows.Forms.GroupBox
@@ -41,7 +41,7 @@ Partial Class frmOpciones
         Me.GroupBox6 = New System.Windows.Forms.GroupBox
         Me.nTiempoJugador = New System.Windows.Forms.NumericUpDown
         Me.GroupBox1.SuspendLayout()
-        CType(Me.nNumeroPartidas, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nNumeroRondas, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox2.SuspendLayout()
         Me.GroupBox3.SuspendLayout()
         Me.GroupBox4.SuspendLayout()
@@ -121,16 +121,16 @@ Partial Class frmOpciones
         Me.btnAceptar.TextAlign = System.Drawing.ContentAlignment.BottomCenter
         Me.btnAceptar.UseVisualStyleBackColor = True
         '
-        'nNumeroPartidas
+        'nNumeroRondas
         '
-        Me.nNumeroPartidas.Location = New System.Drawing.Point(58, 37)
-        Me.nNumeroPartidas.Maximum = New Decimal(New Integer() {10, 0, 0, 0})
-        Me.nNumeroPartidas.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
-        Me.nNumeroPartidas.Name = "nNumeroPartidas"
-        Me.nNumeroPartidas.Size = New System.Drawing.Size(36, 21)
-        Me.nNumeroPartidas.TabIndex = 18
-        Me.nNumeroPartidas.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.nNumeroPartidas.Value = New Decimal(New Integer() {2, 0, 0, 0})
+        Me.nNumeroRondas.Location = New System.Drawing.Point(58, 37)
+        Me.nNumeroRondas.Maximum = New Decimal(New Integer() {10, 0, 0, 0})
+        Me.nNumeroRondas.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.nNumeroRondas.Name = "nNumeroRondas"
+        Me.nNumeroRondas.Size = New System.Drawing.Size(36, 21)
+        Me.nNumeroRondas.TabIndex = 18
+        Me.nNumeroRondas.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.nNumeroRondas.Value = New Decimal(New Integer() {2, 0, 0, 0})
         '
         'txtPuntosNecesariosVocal
         '
@@ -143,7 +143,7 @@ Partial Class frmOpciones
         '
         'GroupBox2
         '
-        Me.GroupBox2.Controls.Add(Me.nNumeroPartidas)
+        Me.GroupBox2.Controls.Add(Me.nNumeroRondas)
         Me.GroupBox2.Location = New System.Drawing.Point(12, 129)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(155, 65)
@@ -253,7 +253,7 @@ Partial Class frmOpciones
         Me.Text = "Opciones"
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
-        CType(Me.nNumeroPartidas, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.nNumeroRondas, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox2.ResumeLayout(False)
         Me.GroupBox3.ResumeLayout(False)
         Me.GroupBox3.PerformLayout()
@@ -273,7 +273,7 @@ Partial Class frmOpciones
     Friend WithEvents cbCitas As System.Windows.Forms.CheckBox
     Friend WithEvents btnCerrar As System.Windows.Forms.Button
     Friend WithEvents btnAceptar As System.Windows.Forms.Button
-    Friend WithEvents nNumeroPartidas As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nNumeroRondas As System.Windows.Forms.NumericUpDown
     Friend WithEvents txtPuntosNecesariosVocal As System.Windows.Forms.TextBox
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox

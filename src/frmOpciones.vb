@@ -65,7 +65,7 @@ Public Class frmOpciones
         nTiempoJugador.Value = CInt(leerResultados.Item("tiempoJugador") / 1000)
 
         ' The stored round count must lie between 1 and 10, or setting Value throws.
-        nNumeroPartidas.Value = CInt(leerResultados.Item("rondas"))
+        nNumeroRondas.Value = CInt(leerResultados.Item("rondas"))
         leerResultados.Close()
 
     End Sub
@@ -117,7 +117,7 @@ Public Class frmOpciones
             listaValores.Add("No")
         End If
 
-        listaValores.Add(nNumeroPartidas.Value)
+        listaValores.Add(nNumeroRondas.Value)
         listaValores.Add(txtPuntosNecesariosVocal.Text)
         listaValores.Add(txtPuntosResolverPanel.Text)
         listaValores.Add(txtPanelResuelto.Text)

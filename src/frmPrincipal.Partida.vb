@@ -269,35 +269,35 @@ Partial Public Class frmPrincipal
             aCuenta = File.ReadAllLines(Application.StartupPath.ToString & "\ref.txt")
             ' The upper bound of Random.Next is exclusive, so the index stays within the file's
             ' lines.
-            nNumFic = fRandom.Next(0, aCuenta.GetLength(0))
+            nLineaFrase = fRandom.Next(0, aCuenta.GetLength(0))
 
             ' An odd index is lowered by one, so only even lines of ref.txt and cit.txt are ever
             ' chosen. For example, 7 becomes 6. fra.txt can return any line.
-            If nNumFic <> 0 Then
-                If nNumFic Mod 2 = 1 Then
-                    nNumFic -= 1
+            If nLineaFrase <> 0 Then
+                If nLineaFrase Mod 2 = 1 Then
+                    nLineaFrase -= 1
                 End If
             End If
 
-            cFrase = aCuenta(nNumFic).ToString()
+            cFrase = aCuenta(nLineaFrase).ToString()
 
         ElseIf cNombreFichero = "cit" Then
             aCuenta = File.ReadAllLines(Application.StartupPath.ToString & "\cit.txt")
-            nNumFic = fRandom.Next(0, aCuenta.GetLength(0))
+            nLineaFrase = fRandom.Next(0, aCuenta.GetLength(0))
 
-            If nNumFic <> 0 Then
-                If nNumFic Mod 2 = 1 Then
-                    nNumFic -= 1
+            If nLineaFrase <> 0 Then
+                If nLineaFrase Mod 2 = 1 Then
+                    nLineaFrase -= 1
                 End If
             End If
 
-            cFrase = aCuenta(nNumFic).ToString
+            cFrase = aCuenta(nLineaFrase).ToString
 
         ElseIf cNombreFichero = "fra" Then
             aCuenta = File.ReadAllLines(Application.StartupPath.ToString & "\fra.txt")
-            nNumFic = fRandom.Next(0, aCuenta.GetLength(0))
+            nLineaFrase = fRandom.Next(0, aCuenta.GetLength(0))
 
-            cFrase = aCuenta(nNumFic).ToString
+            cFrase = aCuenta(nLineaFrase).ToString
         End If
 
         ' Phrases longer than 50 characters come back empty so that PrepararPanel draws again.

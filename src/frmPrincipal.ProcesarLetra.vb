@@ -630,7 +630,7 @@ Partial Public Class frmPrincipal
 
                 ' Points are added before the message is built. The message works out its own
                 ' product: for 3 tiles at 50 it reads "3 x 50 = 150 puntos".
-                Call Sumarpuntos(aLetras.Count, False)
+                Call SumarPuntos(aLetras.Count, False)
 
                 ' The two texts differ only in "letra" versus "letras".
                 If aLetras.Count = 1 Then

@@ -19,8 +19,8 @@ Partial Public Class frmPrincipal
     ''' The panel counts as solved only when this equals nNumeroLetrasPanel exactly.
     ''' </summary>
     Public Shared nLetrasAcertadas As Int32
-    Public Shared nPuntosResoverPanel As Int32
-    Public Shared nPuntosNecesariosResoverPanel As Int32
+    Public Shared nPuntosResolverPanel As Int32
+    Public Shared nPuntosNecesariosResolverPanel As Int32
     Public Shared nTiempoJugador As Int32
     Public Shared nTurno As Int32
     Public Shared nMaximoRondas As Int32
@@ -36,7 +36,7 @@ Partial Public Class frmPrincipal
     Private nTurnoJugadorPanel As Int32
     Private nPuntosJugador As Int32
     Private nTiempo As Int32
-    Private nNumFic As Int32
+    Private nLineaFrase As Int32
     Private bLicencia As Boolean
     Private cFrasePanel As String
     Private cNombreComienzaPartida As String
@@ -63,17 +63,17 @@ Partial Public Class frmPrincipal
 #Region "PuntosJugadorPanel"
     ''' <summary>
     ''' The parameter bPanelResuelto hides the shared field of the same name, so only the caller's
-    ''' value counts here. When it is True, the turn player's panel score gains nPuntosResoverPanel.
+    ''' value counts here. When it is True, the turn player's panel score gains nPuntosResolverPanel.
     ''' Then every seated player's panel score is added to that player's total.
     ''' </summary>
-    Private Sub Sumarpuntos(ByVal nNumeroLetras As Int32, ByVal bPanelResuelto As Boolean)
+    Private Sub SumarPuntos(ByVal nNumeroLetras As Int32, ByVal bPanelResuelto As Boolean)
 
         '---*** Suma puntos al panel y resolver panel o letra de jugador ***---
 
         If nTurno = 1 Then
             'suma los puntos según el panel ganado con la tirada de una letra de una frase resuelta, ganando varios puntos y quedarse con la caja
             If bPanelResuelto = True Then
-                lblPuntosPanel1.Text = CStr(nPuntosResoverPanel + CInt(lblPuntosPanel1.Text))
+                lblPuntosPanel1.Text = CStr(nPuntosResolverPanel + CInt(lblPuntosPanel1.Text))
             Else
                 ' Each matching letter pays the drawn amount. For example, 225 points with 3
                 ' matching letters adds 675. nTurno must point to a seated player, because an
@@ -84,7 +84,7 @@ Partial Public Class frmPrincipal
         ElseIf nTurno = 2 Then
             'suma los puntos según el panel ganado con la tirada de una letra de una frase resuelta, ganando varios puntos y quedarse con la caja
             If bPanelResuelto = True Then
-                lblPuntosPanel2.Text = CStr(nPuntosResoverPanel + CInt(lblPuntosPanel2.Text))
+                lblPuntosPanel2.Text = CStr(nPuntosResolverPanel + CInt(lblPuntosPanel2.Text))
             Else
                 lblPuntosPanel2.Text = CStr(nCantidadEnJuego * nNumeroLetras + CInt(lblPuntosPanel2.Text))
             End If
@@ -92,7 +92,7 @@ Partial Public Class frmPrincipal
         ElseIf nTurno = 3 Then
             'suma los puntos según el panel ganado con la tirada de una letra de una frase resuelta, ganando varios puntos y quedarse con la caja
             If bPanelResuelto = True Then
-                lblPuntosPanel3.Text = CStr(nPuntosResoverPanel + CInt(lblPuntosPanel3.Text))
+                lblPuntosPanel3.Text = CStr(nPuntosResolverPanel + CInt(lblPuntosPanel3.Text))
             Else
                 lblPuntosPanel3.Text = CStr(nCantidadEnJuego * nNumeroLetras + CInt(lblPuntosPanel3.Text))
             End If
@@ -100,7 +100,7 @@ Partial Public Class frmPrincipal
         ElseIf nTurno = 4 Then
             'suma los puntos según el panel ganado con la tirada de una letra de una frase resuelta, ganando varios puntos y quedarse con la caja
             If bPanelResuelto = True Then
-                lblPuntosPanel4.Text = CStr(nPuntosResoverPanel + CInt(lblPuntosPanel4.Text))
+                lblPuntosPanel4.Text = CStr(nPuntosResolverPanel + CInt(lblPuntosPanel4.Text))
             Else
                 lblPuntosPanel4.Text = CStr(nCantidadEnJuego * nNumeroLetras + CInt(lblPuntosPanel4.Text))
             End If
@@ -256,8 +256,8 @@ Partial Public Class frmPrincipal
 
         'almacena los siguientes datos del fichero BBDD
         nPuntosComprarVocal = CInt(dr("puntos_comprar_vocal")) 'puntos que cuesta comprar una vocal
-        nPuntosNecesariosResoverPanel = CInt(dr("puntos_necesarios_resolver_panel")) 'mínimos puntos necesarios para resolver panel
-        nPuntosResoverPanel = CInt(dr("puntos_resolver_panel")) 'puntos que se ganan por resolver panel
+        nPuntosNecesariosResolverPanel = CInt(dr("puntos_necesarios_resolver_panel")) 'mínimos puntos necesarios para resolver panel
+        nPuntosResolverPanel = CInt(dr("puntos_resolver_panel")) 'puntos que se ganan por resolver panel
         If dr("sonido") = "Si" Then
             bSonido = True
         Else
@@ -301,7 +301,7 @@ Partial Public Class frmPrincipal
     ''' The three outcomes are losing the turn, an extra turn with letters unlocked, or a prize with
     ''' letters unlocked.
     ''' </summary>
-    Private Sub Resultadosorteo()
+    Private Sub ResultadoSorteo()
 
         '---*** Obtiene información sobre el sorteo de la cantidad en juego o fallo por más de 1000 puntos ***---
 
@@ -340,7 +340,7 @@ Partial Public Class frmPrincipal
     End Sub
 
     ''' <summary>
-    ''' Resultadosorteo reads the value set here, so this must run first. Valid images are 0 to 15.
+    ''' ResultadoSorteo reads the value set here, so this must run first. Valid images are 0 to 15.
     ''' Any other index leaves the previous amount in place. Images 1 and 7 both pay 25, and images
     ''' 4 and 14 both pay 50.
     ''' </summary>
@@ -358,13 +358,13 @@ Partial Public Class frmPrincipal
         If nImagenSorteo = 6 Then nCantidadEnJuego = 75
         If nImagenSorteo = 7 Then nCantidadEnJuego = 25
         If nImagenSorteo = 8 Then nCantidadEnJuego = 500
-        ' 1000 is not a prize. Resultadosorteo treats it as losing the turn, so no image may ever
+        ' 1000 is not a prize. ResultadoSorteo treats it as losing the turn, so no image may ever
         ' pay exactly 1000 points.
         If nImagenSorteo = 9 Then nCantidadEnJuego = 1000
         If nImagenSorteo = 10 Then nCantidadEnJuego = 150
         If nImagenSorteo = 11 Then nCantidadEnJuego = 350
         If nImagenSorteo = 12 Then nCantidadEnJuego = 200
-        ' 1001 is not a prize either. Resultadosorteo treats it as an extra turn, and no letter is
+        ' 1001 is not a prize either. ResultadoSorteo treats it as an extra turn, and no letter is
         ' scored with it.
         If nImagenSorteo = 13 Then nCantidadEnJuego = 1001 'nImagenSorteo, donde están los colores de la caja de panles que indican el siguiente resultado del algoritmo
         If nImagenSorteo = 14 Then nCantidadEnJuego = 50
@@ -390,7 +390,7 @@ Partial Public Class frmPrincipal
     End Sub
 
     ''' <summary>
-    ''' An empty name label marks a seat as unused, and Sumarpuntos checks for it. The point labels
+    ''' An empty name label marks a seat as unused, and SumarPuntos checks for it. The point labels
     ''' of unused seats hold "", so nTurno must never select them.
     ''' </summary>
     Private Sub Jugadores()

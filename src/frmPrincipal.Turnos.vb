@@ -546,7 +546,7 @@ Partial Public Class frmPrincipal
     Private Sub ComprobarPanelResuelto(ByVal bFinAutomaticamente As Boolean)
 
         'ByVal bFinAutomaticamente As Boolean ===> True el panel se resolvió cuando se pulsó el botón "Pasatiempo".
-        '                                          En este caso el panel fue finalizado porque se acabó el tiempo. Ergo no obtubo nPuntosResoverPanel 
+        '                                          En este caso el panel fue finalizado porque se acabó el tiempo. Ergo no obtubo nPuntosResolverPanel 
 
 
         If bPanelResuelto Then
@@ -560,11 +560,11 @@ Partial Public Class frmPrincipal
 
             Else
 
-                ' Only a panel solved by the player shows nPuntosResoverPanel and adds points. A
+                ' Only a panel solved by the player shows nPuntosResolverPanel and adds points. A
                 ' panel finished by the timer shows 0 and adds nothing.
-                Dim o As New frmMensaje(False, False, False, nTurnoRonda, TurnoJugador(), nPuntosResoverPanel, My.Application.OpenForms("frmPrincipal"))
+                Dim o As New frmMensaje(False, False, False, nTurnoRonda, TurnoJugador(), nPuntosResolverPanel, My.Application.OpenForms("frmPrincipal"))
                 o.ShowDialog()
-                Sumarpuntos(0, True)
+                SumarPuntos(0, True)
             End If
             '-------------------- Fin Resolver Panel
 
@@ -573,7 +573,7 @@ Partial Public Class frmPrincipal
             CambiarRonda()
 
             ' CambiarRonda must run before this test because it is what advances nRonda.
-            If ComprobarFinpartida() Then
+            If ComprobarFinPartida() Then
                 'Mensaje
                 Dim o As New frmMensaje(False, True, False, 0, TurnoJugador(), nPuntosJugador, My.Application.OpenForms("frmPrincipal"))
                 o.ShowDialog()
@@ -613,7 +613,7 @@ Partial Public Class frmPrincipal
     ''' The game ends only once nRonda is past the limit. Example: with nMaximoRondas = 3, the game
     ''' ends when nRonda becomes 4.
     ''' </summary>
-    Private Function ComprobarFinpartida() As Boolean
+    Private Function ComprobarFinPartida() As Boolean
 
         'Devuelve True si la partida ha finalizado 
         'Devuelve False si la partida todavía no ha acabado
@@ -725,7 +725,7 @@ Partial Public Class frmPrincipal
             CantidadEnJuego()
             ' CantidadEnJuego runs first, and the amount it sets decides below whether the turn
             ' timer starts.
-            Resultadosorteo()
+            ResultadoSorteo()
             btnResolver.Enabled = True 'Poder resolver el panel
             btnResolver.BackColor = Color.Yellow
 

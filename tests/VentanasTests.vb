@@ -12,7 +12,7 @@ Public Class VentanasTests
         Respuestas.Cuando("frmOpciones", Sub(f)
                                              Dim o As frmOpciones = CType(f, frmOpciones)
                                              cLeido = o.cbCitas.Checked & o.cbSonido.Checked & o.txtPuntosNecesariosVocal.Text & o.txtPuntosResolverPanel.Text &
-                                                      o.txtPanelResuelto.Text & o.nTiempoJugador.Value & o.nNumeroPartidas.Value
+                                                      o.txtPanelResuelto.Text & o.nTiempoJugador.Value & o.nNumeroRondas.Value
                                              o.cbCitas.Checked = False
                                              o.txtPuntosNecesariosVocal.Text = "300"
                                              o.nTiempoJugador.Value = 30
