@@ -106,17 +106,17 @@ Public Class frmMensaje
 	Private Function GanadorPartida() As String
 		GanadorPartida = ""
 		If Val(fFormulario.lblPuntos1.Text) > Val(fFormulario.lblPuntos2.Text) And Val(fFormulario.lblPuntos1.Text) > Val(fFormulario.lblPuntos3.Text) And Val(fFormulario.lblPuntos1.Text) > Val(fFormulario.lblPuntos4.Text) Then
-			GanadorPartida = CStr(fFormulario.lblJugador1.Text)
+			GanadorPartida = fFormulario.lblJugador1.Text
 			
 		Else
 			If Val(fFormulario.lblPuntos2.Text) > Val(fFormulario.lblPuntos1.Text) And Val(fFormulario.lblPuntos2.Text) > Val(fFormulario.lblPuntos3.Text) And Val(fFormulario.lblPuntos2.Text) > Val(fFormulario.lblPuntos4.Text) Then
-				GanadorPartida = CStr(fFormulario.lblJugador2.Text)
+				GanadorPartida = fFormulario.lblJugador2.Text
 			Else
 				If Val(fFormulario.lblPuntos3.Text) > Val(fFormulario.lblPuntos1.Text) And Val(fFormulario.lblPuntos3.Text) > Val(fFormulario.lblPuntos2.Text) And Val(fFormulario.lblPuntos3.Text) > Val(fFormulario.lblPuntos4.Text) Then
-					GanadorPartida = CStr(fFormulario.lblJugador3.Text)
+					GanadorPartida = fFormulario.lblJugador3.Text
 				Else
 					If Val(fFormulario.lblPuntos4.Text) > Val(fFormulario.lblPuntos1.Text) And Val(fFormulario.lblPuntos4.Text) > Val(fFormulario.lblPuntos2.Text) And Val(fFormulario.lblPuntos4.Text) > Val(fFormulario.lblPuntos3.Text) Then
-						GanadorPartida = CStr(fFormulario.lblJugador4.Text)
+						GanadorPartida = fFormulario.lblJugador4.Text
 					Else
 						GanadorPartida = ""
 					End If

@@ -16,22 +16,15 @@ Public Class frmOpciones
     End Sub
 
     Private Sub btnAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAceptar.Click
-        Dim Campos As New ArrayList
-        Dim Valores As New ArrayList, TipoValores As New ArrayList
-
         ' At least one phrase kind must stay chosen before saving.
         If cbRefranes.Checked = False And cbCitas.Checked = False And cbFrases.Checked = False Then
             MsgBox("Debes seleccionar a menos un tipo de frase que deseas para los paneles.", MsgBoxStyle.Information)
             Exit Sub
         End If
 
-        Campos = Me.Campos
-        Valores = Me.Valores
-        TipoValores = Me.TipoValores
-
         ' The filter matches any row whose refranes is not empty, and a count of 0 means no row
         ' was changed.
-        If cBBDD.ModificarRegistros(cBBDD.Conexion, "Opciones", Campos, Valores, TipoValores, "refranes<>''") = 0 Then
+        If cBBDD.ModificarRegistros(cBBDD.Conexion, "Opciones", Campos(), Valores(), TipoValores(), "refranes<>''") = 0 Then
             MsgBox("Error al modificar los datos.", MsgBoxStyle.Critical)
             Exit Sub
         End If

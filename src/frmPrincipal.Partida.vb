@@ -224,10 +224,8 @@ Partial Public Class frmPrincipal
     Private Sub tsAyuda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsAyuda.Click
 
         Dim cPath As String = Application.StartupPath & "\El panel de la suerte.chm"
-        Dim proceso As Process
 
         Try
-            proceso = New Process
             ' Process.Start opens the .chm with its associated viewer. Any failure, such as a
             ' missing file, ends in the message below.
             Process.Start(cPath)
@@ -266,7 +264,7 @@ Partial Public Class frmPrincipal
 
         If cNombreFichero = "ref" Then
 
-            aCuenta = File.ReadAllLines(Application.StartupPath.ToString & "\ref.txt")
+            aCuenta = File.ReadAllLines(Application.StartupPath & "\ref.txt")
             ' The upper bound of Random.Next is exclusive, so the index stays within the file's
             ' lines.
             nLineaFrase = fRandom.Next(0, aCuenta.GetLength(0))
@@ -279,10 +277,10 @@ Partial Public Class frmPrincipal
                 End If
             End If
 
-            cFrase = aCuenta(nLineaFrase).ToString()
+            cFrase = aCuenta(nLineaFrase)
 
         ElseIf cNombreFichero = "cit" Then
-            aCuenta = File.ReadAllLines(Application.StartupPath.ToString & "\cit.txt")
+            aCuenta = File.ReadAllLines(Application.StartupPath & "\cit.txt")
             nLineaFrase = fRandom.Next(0, aCuenta.GetLength(0))
 
             If nLineaFrase <> 0 Then
@@ -291,13 +289,13 @@ Partial Public Class frmPrincipal
                 End If
             End If
 
-            cFrase = aCuenta(nLineaFrase).ToString
+            cFrase = aCuenta(nLineaFrase)
 
         ElseIf cNombreFichero = "fra" Then
-            aCuenta = File.ReadAllLines(Application.StartupPath.ToString & "\fra.txt")
+            aCuenta = File.ReadAllLines(Application.StartupPath & "\fra.txt")
             nLineaFrase = fRandom.Next(0, aCuenta.GetLength(0))
 
-            cFrase = aCuenta(nLineaFrase).ToString
+            cFrase = aCuenta(nLineaFrase)
         End If
 
         ' Phrases longer than 50 characters come back empty so that PrepararPanel draws again.
@@ -349,7 +347,6 @@ Partial Public Class frmPrincipal
     Private Function SacarPalabrasFrase(ByVal cFrase As String) As ArrayList
         Dim aPalabras As New ArrayList
         Dim cPalabra As String = ""
-        Dim cLetra As String = ""
         Dim nLimite As Integer = 0
 
         ' Without the trailing space, the last word would never reach the Add below.
@@ -408,16 +405,15 @@ Partial Public Class frmPrincipal
 
     Private Function EscribirLinea(ByVal aLinea As ArrayList, ByVal aPalabras As ArrayList) As ArrayList
         Dim nLetras As Integer = 0
-        Dim I As Integer
 
         While nLetras < 15
             If aPalabras.Count = 0 Then
                 Exit While
             End If
 
-            If aPalabras.Item(I).ToString.Length + nLetras < 15 Then
+            If aPalabras.Item(0).ToString.Length + nLetras < 15 Then
                 aLinea.Add(aPalabras.Item(0).ToString)
-                nLetras += aPalabras.Item(I).ToString.Length + 1
+                nLetras += aPalabras.Item(0).ToString.Length + 1
                 ' aPalabras is the caller's list, so removed words are gone for the next call. The
                 ' four calls therefore take consecutive words in order.
                 aPalabras.RemoveAt(0)

@@ -12,21 +12,12 @@ Partial Public Class frmPrincipal
         'De la letra pulsada se comprueban todas las casillas del panel y si son correctas se 
         'pasan a ser visibles y se comprueban sus puntos.
         Dim aLetras As New ArrayList
-        Dim nPausa As Integer
+        ' The delay in milliseconds before each matching tile is shown: 700 ms per tile.
         Const nTiempoEspera As Integer = 700
-        Dim nContador As Integer = 0
-        Dim nPausaTurnoExtra As Integer
-
-        ' nPausa is the delay in milliseconds before each matching tile is shown: 700 ms per tile.
-        nPausa = nTiempoEspera
 
         ' The guard comes before the timer is stopped, so a rejected press leaves the player's
         ' countdown running and changes nothing.
         If bBotonesLetrasBloqueados = True Then Exit Sub
-
-        If bTurnoExtra = True Then
-            nPausaTurnoExtra = 10
-        End If
 
         ' Stopped on every path past the guard. Nothing below starts it again.
         tJugador.Enabled = False
@@ -47,7 +38,7 @@ Partial Public Class frmPrincipal
             ' Play returns without waiting for the sound to end, so this sleep is what spaces the
             ' reveals apart. It runs on the UI thread, which handles no input meanwhile. Three
             ' matching tiles hold the form for 3 x 700 = 2100 ms.
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             ' nLetrasAcertadas keeps adding up across calls, while aLetras starts empty on each
             ' call. Refresh paints the tile at once, so the tiles appear one by one.
             lbl1.Visible = True : nLetrasAcertadas += 1 : lbl1.Refresh()
@@ -59,7 +50,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl2.Visible = True : nLetrasAcertadas += 1 : lbl2.Refresh()
         End If
 
@@ -69,7 +60,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl3.Visible = True : nLetrasAcertadas += 1 : lbl3.Refresh()
         End If
 
@@ -79,7 +70,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl4.Visible = True : nLetrasAcertadas += 1 : lbl4.Refresh()
         End If
 
@@ -89,7 +80,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl5.Visible = True : nLetrasAcertadas += 1 : lbl5.Refresh()
         End If
 
@@ -99,7 +90,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl6.Visible = True : nLetrasAcertadas += 1 : lbl6.Refresh()
         End If
 
@@ -109,7 +100,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl7.Visible = True : nLetrasAcertadas += 1 : lbl7.Refresh()
         End If
 
@@ -119,7 +110,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl8.Visible = True : nLetrasAcertadas += 1 : lbl8.Refresh()
         End If
 
@@ -129,7 +120,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl9.Visible = True : nLetrasAcertadas += 1 : lbl9.Refresh()
         End If
 
@@ -139,7 +130,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl10.Visible = True : nLetrasAcertadas += 1 : lbl10.Refresh()
         End If
 
@@ -149,7 +140,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl11.Visible = True : nLetrasAcertadas += 1 : lbl11.Refresh()
         End If
 
@@ -159,7 +150,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl12.Visible = True : nLetrasAcertadas += 1 : lbl12.Refresh()
         End If
 
@@ -169,7 +160,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl13.Visible = True : nLetrasAcertadas += 1 : lbl13.Refresh()
         End If
 
@@ -179,7 +170,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl14.Visible = True : nLetrasAcertadas += 1 : lbl14.Refresh()
         End If
 
@@ -189,7 +180,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl15.Visible = True : nLetrasAcertadas += 1 : lbl15.Refresh()
         End If
 
@@ -199,7 +190,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl16.Visible = True : nLetrasAcertadas += 1 : lbl16.Refresh()
         End If
 
@@ -209,7 +200,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl17.Visible = True : nLetrasAcertadas += 1 : lbl17.Refresh()
         End If
 
@@ -219,7 +210,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl18.Visible = True : nLetrasAcertadas += 1 : lbl18.Refresh()
         End If
 
@@ -229,7 +220,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl19.Visible = True : nLetrasAcertadas += 1 : lbl19.Refresh()
         End If
 
@@ -239,7 +230,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl20.Visible = True : nLetrasAcertadas += 1 : lbl20.Refresh()
         End If
 
@@ -249,7 +240,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl21.Visible = True : nLetrasAcertadas += 1 : lbl21.Refresh()
         End If
 
@@ -259,7 +250,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl22.Visible = True : nLetrasAcertadas += 1 : lbl22.Refresh()
         End If
 
@@ -269,7 +260,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl23.Visible = True : nLetrasAcertadas += 1 : lbl23.Refresh()
         End If
 
@@ -279,7 +270,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl24.Visible = True : nLetrasAcertadas += 1 : lbl24.Refresh()
         End If
 
@@ -289,7 +280,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl25.Visible = True : nLetrasAcertadas += 1 : lbl25.Refresh()
         End If
 
@@ -299,7 +290,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl26.Visible = True : nLetrasAcertadas += 1 : lbl26.Refresh()
         End If
 
@@ -309,7 +300,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl27.Visible = True : nLetrasAcertadas += 1 : lbl27.Refresh()
         End If
 
@@ -319,7 +310,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl28.Visible = True : nLetrasAcertadas += 1 : lbl28.Refresh()
         End If
 
@@ -329,7 +320,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl29.Visible = True : nLetrasAcertadas += 1 : lbl29.Refresh()
         End If
 
@@ -339,7 +330,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl30.Visible = True : nLetrasAcertadas += 1 : lbl30.Refresh()
         End If
 
@@ -349,7 +340,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl31.Visible = True : nLetrasAcertadas += 1 : lbl31.Refresh()
         End If
 
@@ -359,7 +350,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl32.Visible = True : nLetrasAcertadas += 1 : lbl32.Refresh()
         End If
 
@@ -369,7 +360,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl33.Visible = True : nLetrasAcertadas += 1 : lbl33.Refresh()
         End If
 
@@ -379,7 +370,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl34.Visible = True : nLetrasAcertadas += 1 : lbl34.Refresh()
         End If
 
@@ -389,7 +380,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl35.Visible = True : nLetrasAcertadas += 1 : lbl35.Refresh()
         End If
 
@@ -399,7 +390,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl36.Visible = True : nLetrasAcertadas += 1 : lbl36.Refresh()
         End If
 
@@ -409,7 +400,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl37.Visible = True : nLetrasAcertadas += 1 : lbl37.Refresh()
         End If
 
@@ -419,7 +410,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl38.Visible = True : nLetrasAcertadas += 1 : lbl38.Refresh()
         End If
 
@@ -429,7 +420,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl39.Visible = True : nLetrasAcertadas += 1 : lbl39.Refresh()
         End If
 
@@ -439,7 +430,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl40.Visible = True : nLetrasAcertadas += 1 : lbl40.Refresh()
         End If
 
@@ -449,7 +440,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl41.Visible = True : nLetrasAcertadas += 1 : lbl41.Refresh()
         End If
 
@@ -459,7 +450,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl42.Visible = True : nLetrasAcertadas += 1 : lbl42.Refresh()
         End If
 
@@ -469,7 +460,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl43.Visible = True : nLetrasAcertadas += 1 : lbl43.Refresh()
         End If
 
@@ -479,7 +470,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl44.Visible = True : nLetrasAcertadas += 1 : lbl44.Refresh()
         End If
 
@@ -489,7 +480,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl45.Visible = True : nLetrasAcertadas += 1 : lbl45.Refresh()
         End If
 
@@ -499,7 +490,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl46.Visible = True : nLetrasAcertadas += 1 : lbl46.Refresh()
         End If
 
@@ -509,7 +500,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl47.Visible = True : nLetrasAcertadas += 1 : lbl47.Refresh()
         End If
 
@@ -519,7 +510,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl48.Visible = True : nLetrasAcertadas += 1 : lbl48.Refresh()
         End If
 
@@ -529,7 +520,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl49.Visible = True : nLetrasAcertadas += 1 : lbl49.Refresh()
         End If
 
@@ -539,7 +530,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl50.Visible = True : nLetrasAcertadas += 1 : lbl50.Refresh()
         End If
 
@@ -549,7 +540,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl51.Visible = True : nLetrasAcertadas += 1 : lbl51.Refresh()
         End If
 
@@ -559,7 +550,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl52.Visible = True : nLetrasAcertadas += 1 : lbl52.Refresh()
         End If
 
@@ -569,7 +560,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl53.Visible = True : nLetrasAcertadas += 1 : lbl53.Refresh()
         End If
 
@@ -579,7 +570,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl54.Visible = True : nLetrasAcertadas += 1 : lbl54.Refresh()
         End If
 
@@ -589,7 +580,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl55.Visible = True : nLetrasAcertadas += 1 : lbl55.Refresh()
         End If
 
@@ -599,7 +590,7 @@ Partial Public Class frmPrincipal
             If bSonido Then
                 My.Computer.Audio.Play(cSonidoAcierto)
             End If
-            Threading.Thread.Sleep(nPausa)
+            Threading.Thread.Sleep(nTiempoEspera)
             lbl56.Visible = True : nLetrasAcertadas += 1 : lbl56.Refresh()
         End If
 

@@ -211,7 +211,7 @@ Partial Public Class frmPrincipal
     ''' </summary>
     Private Sub DatosBBDD()
         Dim dr As OleDbDataReader
-        Dim nCantidadOpciones As Object = 0
+        Dim nCantidadOpciones As Int32 = 0
         Dim n As Int32 = 0
 
         '---*** Lee el fichero BBDD y selecciona los ficheros de juego ***---
@@ -273,7 +273,7 @@ Partial Public Class frmPrincipal
         nMaximoRondas = CInt(dr("rondas"))
         dr.Close()
         'inicializa el primer fichero de la caja de paneles, para que sea siempre el mismo. El azar es cuando se inicia el juego.
-        cFicheros(0, 1) = CStr(1)
+        cFicheros(0, 1) = "1"
     End Sub
 
     ''' <summary>

@@ -123,10 +123,10 @@ Partial Public Class frmPrincipal
 
         ' Sound paths are built from the executable's folder, so the wav files must sit beside it
         ' under these exact names.
-        cSonidoAcierto = Application.StartupPath.ToString & "\acertar.wav"
-        cSonidoPanelResuelto = Application.StartupPath.ToString & "\Acertar panel.wav"
-        cSonidoSorteo = Application.StartupPath.ToString & "\sorteo.wav"
-        cSonidoError = Application.StartupPath.ToString & "\error.wav"
+        cSonidoAcierto = Application.StartupPath & "\acertar.wav"
+        cSonidoPanelResuelto = Application.StartupPath & "\Acertar panel.wav"
+        cSonidoSorteo = Application.StartupPath & "\sorteo.wav"
+        cSonidoError = Application.StartupPath & "\error.wav"
 
         bPanelResuelto = False
         tsFinalizarPanel.Enabled = False
