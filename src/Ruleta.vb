@@ -3,8 +3,7 @@ Module Ruleta
 #Region "Declaraciones de Constantes o Enumeraciones"
 
   ''' <summary>
-  ''' Si is -1, the same value as True in Visual Basic, and No is 0; Dibujar tests the value against
-  ''' 0.
+  ''' Si is -1, the same value as True in Visual Basic, and No is 0.
   ''' </summary>
   Public Enum DejarRastro
     Si = -1
@@ -195,7 +194,7 @@ Module Ruleta
     For nVel = 0 To nGirar Step nVelocidadRotacion
       ' Bucle que controla los ángulos
 
-      If bDejarRastro = 0 Then
+      If bDejarRastro = DejarRastro.No Then
         ' Refresh erases the previous frame. With DejarRastro.Si every frame stays on screen and
         ' leaves a trail.
         pPictureBox.Refresh()
@@ -311,19 +310,16 @@ Module Ruleta
 
   Public Property TextoCirculos(Optional ByVal nNumero As Integer = 99) As String
     Get
-      Dim Texto As String = ""
       Try
         If nNumero = 99 Then
           ' The rules are the same as for ColoresCirculos: 99 means item 0 on read and append on
           ' write, and an index out of range returns the last text.
-          Texto = aTexto.Item(0)
+          Return aTexto.Item(0)
         Else
-          Texto = aTexto.Item(nNumero)
+          Return aTexto.Item(nNumero)
         End If
-        Return Texto
       Catch
-        Texto = aTexto.Item(aTexto.Count - 1)
-        Return Texto
+        Return aTexto.Item(aTexto.Count - 1)
       End Try
     End Get
 
@@ -505,8 +501,7 @@ Module Ruleta
     ' funcion para calcular la distancia a la que quedan centros los círculos De colores
     ' Con la intencion de dar autonomia al ancho de la imagen
     Dim nPixelporUnidad As Integer = (gMarcoGrafico.Width / 2) / 10
-    Dim nPixel As Integer = nPixelporUnidad * nDistanciaCentro
-    Return nPixel
+    Return nPixelporUnidad * nDistanciaCentro
 
   End Function
 
@@ -519,13 +514,13 @@ Module Ruleta
     ' y el color que hay que poner
     Dim Angulo As Integer = 0
     ' Turns the circle count back into the angle between circles, for example 12 → 30 degrees.
-    If nGradosEntreCirculos = 12 Then  ' 30 grados 
+    If nGradosEntreCirculos = GradosEntreCirculos.Angulo_30_grados Then
       Angulo = 30
-    ElseIf nGradosEntreCirculos = 6 Then ' 60 grados
+    ElseIf nGradosEntreCirculos = GradosEntreCirculos.Angulo_60_grados Then
       Angulo = 60
-    ElseIf nGradosEntreCirculos = 4 Then  ' 90 grados
+    ElseIf nGradosEntreCirculos = GradosEntreCirculos.Angulo_90_grados Then
       Angulo = 90
-    ElseIf nGradosEntreCirculos = 2 Then  ' 180 grados
+    ElseIf nGradosEntreCirculos = GradosEntreCirculos.Angulo_180_grados Then
       Angulo = 180
     End If
     ' This moves the start forward by the number of circles the turn passes: 90 degrees with
