@@ -545,8 +545,8 @@ Partial Public Class frmPrincipal
     ''' </summary>
     Private Sub ComprobarPanelResuelto(ByVal bFinAutomaticamente As Boolean)
 
-        'ByVal bFinAutomaticamente As Boolean ===> True el panel se resolvió cuando se pulsó el botón "Pasatiempo".
-        '                                          En este caso el panel fue finalizado porque se acabó el tiempo. Ergo no obtubo nPuntosResolverPanel 
+        'ByVal bFinAutomaticamente As Boolean ===> True el panel se resolvió cuando se pulsó el botón "Finalizar Panel".
+        '                                          En este caso el panel fue finalizado de forma automática. Ergo no obtuvo nPuntosResolverPanel
 
 
         If bPanelResuelto Then
